@@ -1,0 +1,4 @@
+Partial Public Class ReporteConceptos
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

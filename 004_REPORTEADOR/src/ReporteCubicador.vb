@@ -1,0 +1,79 @@
+''' <summary>
+''' Describes one report and loads its layout from Archivo on demand.
+''' </summary>
+Public Class ReporteCubicador
+
+    Private sNombre As String = String.Empty
+    Private sArchivo As String = String.Empty
+    Private sCategoria As String = String.Empty
+    Private sPlantilla As String = String.Empty
+    Private sReporte As DevExpress.XtraReports.UI.XtraReport = Nothing
+    Private sTipoReporte As String = String.Empty
+
+    Property Plantilla() As String
+        Get
+            Return sPlantilla
+        End Get
+        Set(ByVal value As String)
+            sPlantilla = value
+        End Set
+    End Property
+
+    Property TipoReporte() As String
+        Get
+            Return sTipoReporte
+        End Get
+        Set(ByVal value As String)
+            sTipoReporte = value
+        End Set
+    End Property
+
+    Property Nombre() As String
+        Get
+            Return sNombre
+        End Get
+        Set(ByVal value As String)
+            sNombre = value
+        End Set
+    End Property
+
+    Property Categoria() As String
+        Get
+            Return sCategoria
+        End Get
+        Set(ByVal value As String)
+            sCategoria = value
+        End Set
+    End Property
+
+    Property Archivo() As String
+        Get
+            Return sArchivo
+        End Get
+        Set(ByVal value As String)
+            sArchivo = value
+        End Set
+    End Property
+
+    ReadOnly Property Reporte() As DevExpress.XtraReports.UI.XtraReport
+        Get
+            ' The layout is read once and cached, so changing Archivo afterwards does not reload
+            ' it.
+            If sReporte Is Nothing Then
+                ' With no file name or no file on disk this returns Nothing, and the check repeats
+                ' on each read.
+                If Not String.IsNullOrEmpty(Archivo) AndAlso IO.File.Exists(Archivo) Then
+                    Try
+                        sReporte = New DevExpress.XtraReports.UI.XtraReport
+                        ' Load errors are swallowed here, so callers get no exception.
+                        sReporte = DevExpress.XtraReports.UI.XtraReport.FromFile(Archivo, True)
+                    Catch ex As Exception
+
+                    End Try
+                End If
+            End If
+            Return sReporte
+        End Get
+    End Property
+
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' One page per GENERADOR row; layout and bindings live in the designer file.
+''' </summary>
+Public Class ReporteEntidad
+
+End Class

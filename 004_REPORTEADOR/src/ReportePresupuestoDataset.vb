@@ -1,0 +1,2 @@
+Partial Class ReportePresupuestoDataset
+End Class
