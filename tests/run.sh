@@ -5,6 +5,8 @@ set -uo pipefail
 cd "$(dirname "$0")/.."
 dotnet build Reporteador.sln -nologo -v q -clp:ErrorsOnly || exit 1
 export MONO_IOMAP=all
+# The program reads its keys from the registry: the tests start from an empty one.
+export MONO_REGISTRY_PATH=$(mktemp -d)
 runner="$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 out=$(mktemp -d)
 status=0

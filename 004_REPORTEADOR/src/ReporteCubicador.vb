@@ -2,6 +2,7 @@
 ''' Describes one report and loads its layout from Archivo on demand.
 ''' </summary>
 Public Class ReporteCubicador
+    Inherits BaseReporte
 
     Private sNombre As String = String.Empty
     Private sArchivo As String = String.Empty

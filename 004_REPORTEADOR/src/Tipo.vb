@@ -1,0 +1,6 @@
+''' <summary>
+''' Codes of the TIPO column of the HP tables.
+''' </summary>
+Public Enum Tipo
+    Titulo = 1
+End Enum

@@ -1,0 +1,13 @@
+#!/usr/bin/env bash
+# Starts the reporting program (004) under Mono: builds it if needed, then runs it on the user's
+# display, or inside Xvfb where there is none. Arguments go to the program ("True": test mode).
+set -e
+cd "$(dirname "$0")"
+dotnet build 004_REPORTEADOR/src/REPORTEADOR.vbproj -nologo -v q -clp:ErrorsOnly
+export MONO_IOMAP=all
+exe=004_REPORTEADOR/src/bin/Debug/net48/REPORTEADOR.exe
+if [ -n "${DISPLAY:-}" ]; then
+  exec mono "$exe" "$@"
+else
+  exec xvfb-run -a -s "-screen 0 1280x900x24" mono "$exe" "$@"
+fi
