@@ -12,7 +12,7 @@ out=$(mktemp -d)
 status=0
 for dll in tests/*/bin/Debug/net48/*.Tests.dll; do
   name=$(basename "$dll" .dll)
-  xvfb-run -a mono "$runner" "$dll" -noappdomain -xml "$out/$name.xml" || status=1
+  xvfb-run -a mono "$runner" "$dll" -xml "$out/$name.xml" || status=1
 done
 python3 - "$out" <<'PY'
 import glob, sys, xml.etree.ElementTree as ET

@@ -1,5 +1,4 @@
 Imports System.Data.Common
-Imports System.Data.OleDb
 Public Class AdminConexionApp
 
 
@@ -27,26 +26,38 @@ Public Class AdminConexionApp
     ''' and dispose.
     ''' </summary>
     Public Function ObtenerConexionObra() As DbConnection
-
-        Return New OleDbConnection(dbConnectionString)
-    End Function
-
-
-    Public Function ObtenerConexion(dbConnectionString As String) As DbConnection
-        Return New OleDbConnection(dbConnectionString)
+        Return ObtenerConexion(dbConnectionString)
     End Function
 
     ''' <summary>
-    ''' conn must be an OleDbConnection, or the implicit cast throws.
+    ''' The provider registered as System.Data.OleDb (the framework's own), or the one registered
+    ''' under the invariant name given by the configuration's appSettings key ProveedorOleDb.
+    ''' </summary>
+    Private Shared Function Proveedor() As DbProviderFactory
+        Return DbProviderFactories.GetFactory(If(System.Configuration.ConfigurationManager.AppSettings("ProveedorOleDb"), "System.Data.OleDb"))
+    End Function
+
+    Public Function ObtenerConexion(dbConnectionString As String) As DbConnection
+        Dim conn As DbConnection = Proveedor().CreateConnection()
+        conn.ConnectionString = dbConnectionString
+        Return conn
+    End Function
+
+    ''' <summary>
+    ''' conn must come from the same provider (ObtenerConexion), or setting the command's
+    ''' connection throws.
     ''' </summary>
     Public Shared Function GetAdapter(conn As DbConnection, qry As String) As DbDataAdapter
-
-        Return New OleDbDataAdapter(qry, conn)
+        Dim adapter As DbDataAdapter = Proveedor().CreateDataAdapter()
+        adapter.SelectCommand = CType(GetCommand(conn, qry), DbCommand)
+        Return adapter
     End Function
 
     Public Shared Function GetCommand(conn As DbConnection, qry As String) As Object
-
-        Return New OleDbCommand(qry, conn)
+        Dim cmd As DbCommand = Proveedor().CreateCommand()
+        cmd.CommandText = qry
+        cmd.Connection = conn
+        Return cmd
     End Function
 
 End Class

@@ -167,7 +167,7 @@ Partial Public Class AdminReport
 
                     ' Example: "C:\Cuantificaciones\ObraA" gives nomdwg "ObraA". iddwg keeps the
                     ' full path, which is the value the combo selects.
-                    partesDireccion = Split(obra, "\")
+                    partesDireccion = Split(obra, IO.Path.DirectorySeparatorChar)
                     If Not ReporteadorAPP.IsNullValue(partesDireccion) AndAlso partesDireccion.Length > 0 Then
                         row.nomdwg = partesDireccion(partesDireccion.Length - 1)
                     End If
@@ -201,7 +201,7 @@ Partial Public Class AdminReport
 
         ' The path is built the same way as the PLANOS iddwg values, so it can match the combo's
         ' SelectedValue. Example: "C:\Q" and "P1" give "C:\Q\P1".
-        Dim folderNombreProyecto As String = String.Format("{0}\{1}", ReporteadorAPP.ObtenerRutaCuantificaciones(), ReporteadorAPP.NombreProyectoActual)
+        Dim folderNombreProyecto As String = String.Format("{0}{2}{1}", ReporteadorAPP.ObtenerRutaCuantificaciones(), ReporteadorAPP.NombreProyectoActual, IO.Path.DirectorySeparatorChar)
 
         If Not String.IsNullOrEmpty(folderNombreProyecto) AndAlso IO.Directory.Exists(folderNombreProyecto) Then
             cboObras.SelectedValue = CType(folderNombreProyecto, String)

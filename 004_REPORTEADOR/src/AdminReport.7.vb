@@ -325,9 +325,10 @@ Partial Public Class AdminReport
 
         Dim adap As DbDataAdapter = GetAdapter(conn, sqlGenerador)
         ' Fill does not clear a table first, so these are emptied here. This replaces the GENERADO
-        ' rows that fillDataset loaded into the concept dataset.
+        ' rows that fillDataset loaded into the concept and photo datasets.
         DataSet1.GENERADOR.Rows.Clear()
         ReporteConceptoDataset1.GENERADOR.Rows.Clear()
+        ReporteFotograficoDataset1.GENERADOR.Rows.Clear()
         adap.Fill(Me.DataSet1.GENERADOR)
         adap.Fill(Me.ReporteConceptoDataset1.GENERADOR)
         adap.Fill(Me.ReporteFotograficoDataset1.GENERADOR)
@@ -432,6 +433,13 @@ Partial Public Class AdminReport
                     adapt.Fill(DataSet1.ESCENARIO)
 
                     Me.cboEscenario.DataBindings.Clear()
+                    ' The combo is rebound while Cambiocatalogo is True and left with no
+                    ' selection, so the scenario chosen below is the one whose data is loaded.
+                    Me.cboEscenario.DataSource = Nothing
+                    Me.cboEscenario.DataSource = DataSet1.ESCENARIO.DefaultView
+                    Me.cboEscenario.DisplayMember = "descripcio"
+                    Me.cboEscenario.ValueMember = "idesc"
+                    Me.cboEscenario.SelectedIndex = -1
                     ' Llena con la lista de escenarios del catalogo
                     obraSeleccionada = rowcat!pathcat
                     AsignarEscenarioActual(conn)
@@ -478,13 +486,7 @@ Partial Public Class AdminReport
             End If
 
             Me.DesactivarBotones(False)
-            ' Cambiocatalogo is False here, so rebinding the combo below can raise
-            ' cboEscenario_ValueChanged.
             Cambiocatalogo = False
-            Me.cboEscenario.DataSource = Nothing
-            Me.cboEscenario.DataSource = DataSet1.ESCENARIO.DefaultView
-            Me.cboEscenario.DisplayMember = "descripcio"
-            Me.cboEscenario.ValueMember = "idesc"
         Catch ex As Exception
         End Try
     End Sub

@@ -123,7 +123,7 @@ Public Class ReporteadorAPP
             If obj.GetType().IsAssignableFrom(GetType(ReporteCubicador)) Then
                 dataObj.SetData("ReporteCubicador", obj)
             ElseIf obj.GetType().IsAssignableFrom(GetType(CarpetaCubicador)) Then
-                dataObj.SetData("REPORTEADOR.CarpetaCubicador", obj)
+                dataObj.SetData("CarpetaCubicador", obj)
             End If
 
             Clipboard.SetDataObject(dataObj)

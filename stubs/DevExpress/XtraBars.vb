@@ -66,7 +66,6 @@ Namespace DevExpress.XtraBars
         Private _caption As String = ""
         Private _enabled As Boolean = True
         Private _visibility As BarItemVisibility = BarItemVisibility.Always
-        Private _glyph As Image
 
         Public Event ItemClick As ItemClickEventHandler
 
@@ -78,6 +77,7 @@ Namespace DevExpress.XtraBars
         Public Property Id As Integer
         Public Property Name As String
         Public Property Tag As Object
+        Public Property Glyph As Image
         Public Property LargeGlyph As Image
         Public Property Description As String
         Public Property Hint As String
@@ -112,16 +112,6 @@ Namespace DevExpress.XtraBars
             End Get
             Set(value As BarItemVisibility)
                 _visibility = value
-                OnChanged()
-            End Set
-        End Property
-
-        Public Property Glyph As Image
-            Get
-                Return _glyph
-            End Get
-            Set(value As Image)
-                _glyph = value
                 OnChanged()
             End Set
         End Property
@@ -581,7 +571,7 @@ Namespace DevExpress.XtraBars.Ribbon
     ''' The ribbon, docked at the top of its form: a row of headers for the visible pages, and under it the
     ''' groups of the selected page, each a box of buttons for its item links. Built again when pages, groups,
     ''' links or the selection change; a button follows its item's caption, enabled state, visibility and
-    ''' checked state as they change.
+    ''' checked state as they change. Buttons show captions only, no images.
     ''' </summary>
     Public Class RibbonControl
         Inherits Control
@@ -607,8 +597,9 @@ Namespace DevExpress.XtraBars.Ribbon
             ExpandCollapseItem = New BarButtonItem()
             Toolbar = New RibbonQuickAccessToolbar()
 
-            _body = New FlowLayoutPanel With {.Dock = DockStyle.Fill, .WrapContents = False, .AutoScroll = True, .Name = "Groups"}
-            _headers = New FlowLayoutPanel With {.Dock = DockStyle.Top, .Height = 28, .WrapContents = False, .Name = "PageHeaders"}
+            ' Own colors, so that the ribbon's BackColor and ForeColor (set alike by the form) do not hide the captions.
+            _body = New FlowLayoutPanel With {.Dock = DockStyle.Fill, .WrapContents = False, .AutoScroll = True, .Name = "Groups", .BackColor = SystemColors.Control, .ForeColor = SystemColors.ControlText}
+            _headers = New FlowLayoutPanel With {.Dock = DockStyle.Top, .Height = 28, .WrapContents = False, .Name = "PageHeaders", .BackColor = SystemColors.Control, .ForeColor = SystemColors.ControlText}
             Controls.Add(_body)
             Controls.Add(_headers)
             AddHandler _body.Layout, Sub() FitHeight()
@@ -848,12 +839,10 @@ Namespace DevExpress.XtraBars.Ribbon
                     .Appearance = Appearance.Button,
                     .AutoCheck = False,
                     .AutoSize = True,
-                    .TextImageRelation = TextImageRelation.ImageBeforeText,
                     .Tag = item}
                 AddHandler toggle.Click, Sub() item.PerformClick(link)
                 Watch(item, Sub()
                                 toggle.Text = item.DisplayText
-                                toggle.Image = item.Glyph
                                 toggle.Visible = item.IsShown
                                 toggle.Enabled = item.Enabled
                                 toggle.Checked = If(check IsNot Nothing, check.Checked, button.Down)
@@ -877,7 +866,6 @@ Namespace DevExpress.XtraBars.Ribbon
             End If
             Watch(item, Sub()
                             plain.Text = item.DisplayText & If(subItem IsNot Nothing, " ▾", "")
-                            plain.Image = item.Glyph
                             plain.Visible = item.IsShown
                             plain.Enabled = item.Enabled
                         End Sub)
@@ -931,7 +919,7 @@ Namespace DevExpress.XtraBars.Ribbon
                 Dim item = link.Item
                 If Not item.IsShown Then Continue For
                 If link.BeginGroup AndAlso target.Count > 0 Then target.Add(New ToolStripSeparator())
-                Dim entry As New ToolStripMenuItem(item.DisplayText, item.Glyph) With {.Enabled = item.Enabled, .Name = "Item_" & item.Name, .Tag = item}
+                Dim entry As New ToolStripMenuItem(item.DisplayText) With {.Enabled = item.Enabled, .Name = "Item_" & item.Name, .Tag = item}
                 Dim nested = TryCast(item, BarSubItem)
                 If nested IsNot Nothing Then
                     AddMenuLinks(entry.DropDownItems, nested.ItemLinks)
