@@ -12,7 +12,7 @@ Imports System.IO
 Imports System.Xml
 Imports Microsoft.Win32
 
-Module Programa
+Public Module Programa
 
     ''' <summary>The demo folder, absolute, with '/' separators.</summary>
     Private raiz As String

@@ -28,9 +28,20 @@ Namespace DevExpress.XtraPrinting.Preview
         End Sub
     End Class
 
-    ''' <summary>Runs the print preview commands of a ribbon on a print control.</summary>
+    ''' <summary>
+    ''' Runs the print preview commands of a ribbon on a print control. Attaching a print control
+    ''' enables the ribbon's preview items of this controller whose commands the control carries
+    ''' out (zoom and page navigation); detaching it disables them.
+    ''' </summary>
     Public Class PrintRibbonController
         Inherits RibbonControllerBase
+
+        Private Shared ReadOnly Handled As PrintingSystemCommand() = {
+            PrintingSystemCommand.ZoomIn, PrintingSystemCommand.ZoomOut, PrintingSystemCommand.Zoom,
+            PrintingSystemCommand.ShowFirstPage, PrintingSystemCommand.ShowPrevPage,
+            PrintingSystemCommand.ShowNextPage, PrintingSystemCommand.ShowLastPage}
+
+        Private _printControl As PrintControl
 
         Public Sub New()
         End Sub
@@ -40,6 +51,18 @@ Namespace DevExpress.XtraPrinting.Preview
         End Sub
 
         Public Property PrintControl As PrintControl
+            Get
+                Return _printControl
+            End Get
+            Set(value As PrintControl)
+                _printControl = value
+                If RibbonControl Is Nothing Then Return
+                For Each item As DevExpress.XtraBars.BarItem In RibbonControl.Items
+                    Dim p As PrintPreviewBarItem = TryCast(item, PrintPreviewBarItem)
+                    If p IsNot Nothing AndAlso p.ContextSpecifier Is Me AndAlso Array.IndexOf(Handled, p.Command) >= 0 Then p.Enabled = value IsNot Nothing
+                Next
+            End Set
+        End Property
     End Class
 
     ''' <summary>Toolbars of a print control, for previews shown without a ribbon.</summary>
@@ -68,12 +91,18 @@ Namespace DevExpress.XtraPrinting.Preview
         End Sub
     End Class
 
-    ''' <summary>A preview button bound to a printing system command.</summary>
+    ''' <summary>A preview button bound to a printing system command; a click runs the command on the print control of its preview controller.</summary>
     Public Class PrintPreviewBarItem
         Inherits DevExpress.XtraBars.BarButtonItem
 
         Public Property Command As PrintingSystemCommand = PrintingSystemCommand.None
         Public Property ContextSpecifier As RibbonControllerBase
+
+        Protected Overrides Sub OnClick(link As DevExpress.XtraBars.BarItemLink)
+            MyBase.OnClick(link)
+            Dim controller As PrintRibbonController = TryCast(ContextSpecifier, PrintRibbonController)
+            If controller IsNot Nothing AndAlso controller.PrintControl IsNot Nothing Then controller.PrintControl.ExecCommand(Command)
+        End Sub
     End Class
 
     ''' <summary>A status text of the preview; Type names what it shows ("PageOfPages", "ZoomFactorText").</summary>

@@ -169,6 +169,13 @@ Namespace DevExpress.XtraReports.UI
 
         Public Property Name As String
 
+        ''' <summary>The font set on this element itself, or Nothing when it takes its parent's.</summary>
+        Friend ReadOnly Property OwnFont As Font
+            Get
+                Return _font
+            End Get
+        End Property
+
         Public Property Text As String
             Get
                 Return _text
@@ -236,6 +243,10 @@ Namespace DevExpress.XtraReports.UI
         Protected Overridable Sub OnBeforePrint(e As PrintEventArgs)
             RaiseEvent BeforePrint(Me, e)
         End Sub
+
+        Friend Sub RaiseBeforePrint(e As PrintEventArgs)
+            OnBeforePrint(e)
+        End Sub
     End Class
 
     Public Class XRLabel
@@ -246,7 +257,7 @@ Namespace DevExpress.XtraReports.UI
         Public Property Angle As Single
     End Class
 
-    ''' <summary>Shows page numbers; for now it is a label.</summary>
+    ''' <summary>Shows the number of the page it is printed on.</summary>
     Public Class XRPageInfo
         Inherits XRLabel
     End Class
@@ -359,7 +370,8 @@ Namespace DevExpress.XtraReports.UI
 
     ''' <summary>
     ''' A report: page settings, data source and bands. The program's report classes inherit it.
-    ''' Sizes are in hundredths of an inch.
+    ''' Sizes are in hundredths of an inch. CreateDocument, SaveLayout and FromFile are carried out
+    ''' by ReportRenderer (XtraReportsRender.vb) and ReportLayout (XtraReportsLayout.vb).
     ''' </summary>
     Public Class XtraReport
         Inherits XRControl
@@ -388,22 +400,30 @@ Namespace DevExpress.XtraReports.UI
         ''' <summary>Holds the document CreateDocument builds.</summary>
         Public ReadOnly Property PrintingSystem As PrintingSystemBase
             Get
-                If _printingSystem Is Nothing Then _printingSystem = New PrintingSystemBase()
+                If _printingSystem Is Nothing Then
+                    _printingSystem = New PrintingSystemBase()
+                    _printingSystem.Owner = Me
+                End If
                 Return _printingSystem
             End Get
         End Property
 
-        ''' <summary>Builds the report's pages into PrintingSystem. Not done yet.</summary>
+        ''' <summary>
+        ''' Builds the report's pages into PrintingSystem: the bands' texts, the detail band once
+        ''' per row of DataSource (DataMember names the table; a view's RowFilter is honoured).
+        ''' </summary>
         Public Sub CreateDocument()
+            ReportRenderer.Render(Me, PrintingSystem)
         End Sub
 
-        ''' <summary>Writes the report's layout to a file. Not done yet.</summary>
+        ''' <summary>Writes the report's layout (settings, bands, controls, bindings) to an XML file.</summary>
         Public Sub SaveLayout(fileName As String)
+            ReportLayout.Save(Me, fileName)
         End Sub
 
-        ''' <summary>Reads a report layout from a file. For now the report comes back empty.</summary>
+        ''' <summary>Reads a report layout written by SaveLayout.</summary>
         Public Shared Function FromFile(path As String, loadState As Boolean) As XtraReport
-            Return New XtraReport()
+            Return ReportLayout.Load(path)
         End Function
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

@@ -3,7 +3,7 @@ Imports Xunit
 
 ''' <summary>
 ''' The program's start: splash, then the main window on the administration page; the registry
-''' keys it reads. The test run points the registry at an empty folder.
+''' keys it reads. The test run starts from an empty registry.
 ''' </summary>
 Public Class ArranqueTests
 
@@ -17,6 +17,7 @@ Public Class ArranqueTests
 
     <Fact>
     Public Sub MissingRegistryKeyShowsWarning()
+        Instalacion.BorrarRegistro()
         Dim escritorio As New Escritorio()
         escritorio.Ejecutar(Sub(ventana)
                             End Sub)
