@@ -321,9 +321,10 @@ Partial Public Class AdminReport
                     direccionNueva = reporteSeleccionado.Archivo.Substring(0, reporteSeleccionado.Archivo.Length - (normalizaString(reporteSeleccionado.Nombre) & ".repx").Length)
                     direccionNueva = direccionNueva & normalizaString(nuevoNombre) & ".repx"
                     ' RenameFile also takes just the new file name, so the report stays in its
-                    ' current folder.
+                    ' current folder. The name is the last part of direccionNueva, so a prefix
+                    ' before the old name (the type in "2Total.repx") stays in the file as in Archivo.
                     My.Computer.FileSystem.RenameFile(reporteSeleccionado.Archivo, _
-                                                      normalizaString(nuevoNombre) & ".repx")
+                                                      direccionNueva.Substring(direccionNueva.LastIndexOf("\"c) + 1))
                     reporteSeleccionado.Archivo = direccionNueva
                 Catch ex As Exception
                 End Try

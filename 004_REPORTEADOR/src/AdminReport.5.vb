@@ -397,6 +397,8 @@ Partial Public Class AdminReport
     Private Sub tiporeporte()
         Dim formtr As New REPORTEADOR.TipoReporte
         formtr.DefaultLookAndFeel1 = Me.DefaultLookAndFeel1
+        ' The dialog lists the index's template reports (Plantilla 1) after the built-in types.
+        formtr.DirPlantillas = ReporteadorAPP.RutaReporteador & "\CubiCADor.xml"
         ' The per-project panel takes precedence when both panels are visible. If neither is,
         ' selectedPanel keeps its default.
         If (PanelReportesPorObra.Visibility = DockVisibility.Visible) OrElse (PanelReportesPorObra.Visibility = DockVisibility.AutoHide) Then

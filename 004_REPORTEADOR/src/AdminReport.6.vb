@@ -663,11 +663,12 @@ Partial Public Class AdminReport
                     Dim reporteobjCopiar As ReporteCubicador = CType(nodoCopiar.Tag, ReporteCubicador)
                     Dim reporte As New ReporteCubicador
                     reporte.Nombre = reporteobjCopiar.Nombre
-                    ' Only Nombre, Archivo, Categoria and Plantilla are carried into the new tag,
-                    ' and the copy always shows image 1 whatever its type.
+                    ' Nombre, Archivo, Categoria, Plantilla and TipoReporte are carried into the
+                    ' new tag, and the copy always shows image 1 whatever its type.
                     reporte.Archivo = reporteobjCopiar.Archivo.Replace(oldPath, newpath)
                     reporte.Categoria = reporteobjCopiar.Categoria
                     reporte.Plantilla = reporteobjCopiar.Plantilla
+                    reporte.TipoReporte = reporteobjCopiar.TipoReporte
                     newNodo.Tag = reporte
                     newNodo.ImageIndex = 1
                     newNodo.SelectedImageIndex = 1

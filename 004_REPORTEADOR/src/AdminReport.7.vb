@@ -51,7 +51,9 @@ Partial Public Class AdminReport
                 ' Reportes\Obra1\Resumen.repx.
                 If Not File.Exists(direccion) Then
                     If cortar Then
+                        ' As for a folder: later pastes copy.
                         File.Move(nodoReporteCopiado.Archivo, direccion)
+                        cortar = False
                     Else
                         File.Copy(nodoReporteCopiado.Archivo, direccion)
                     End If

@@ -1,6 +1,8 @@
 ''' <summary>
 ''' Describes one report folder: the tag of a folder node, with its name and its folder on disk.
 ''' </summary>
+' Serializable, as the clipboard carries it (ReporteadorAPP.AñadirObjetoPapelera).
+<Serializable>
 Public Class CarpetaCubicador
 
     Private sNombre As String = String.Empty

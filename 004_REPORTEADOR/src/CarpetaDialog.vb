@@ -34,7 +34,8 @@ Public Class CarpetaDialog
     End Sub
 
     Private Sub btnOk_Click(sender As System.Object, e As System.EventArgs) Handles btnOk.Click
+        ' Setting the result closes the modal dialog through OnClosing. No Close call: after a
+        ' refused name it could close the dialog anyway.
         Me.DialogResult = Windows.Forms.DialogResult.OK
-        Me.Close()
     End Sub
 End Class

@@ -87,7 +87,13 @@ Public Class ExportDialog
             End Select
             ' Opens the written file with its associated program. If this throws, False is
             ' returned and the dialog stays open, although the file already exists.
-            System.Diagnostics.Process.Start(d)
+            ' Mono's shell execute only runs programs (a document gives "Access denied") and does
+            ' not pass it on to the desktop's opener, so there the opener is called by name.
+            If Environment.OSVersion.Platform = PlatformID.Unix Then
+                System.Diagnostics.Process.Start("xdg-open", """" & d.Replace("\", "/") & """")
+            Else
+                System.Diagnostics.Process.Start(d)
+            End If
 
             Return True
         Catch ex As Exception

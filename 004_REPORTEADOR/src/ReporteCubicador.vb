@@ -1,6 +1,8 @@
 ''' <summary>
 ''' Describes one report and loads its layout from Archivo on demand.
 ''' </summary>
+' Serializable, as the clipboard carries it (ReporteadorAPP.AñadirObjetoPapelera).
+<Serializable>
 Public Class ReporteCubicador
     Inherits BaseReporte
 
@@ -8,7 +10,8 @@ Public Class ReporteCubicador
     Private sArchivo As String = String.Empty
     Private sCategoria As String = String.Empty
     Private sPlantilla As String = String.Empty
-    Private sReporte As DevExpress.XtraReports.UI.XtraReport = Nothing
+    ' Not carried on the clipboard: a copy reads the layout again from Archivo.
+    <NonSerialized> Private sReporte As DevExpress.XtraReports.UI.XtraReport = Nothing
     Private sTipoReporte As String = String.Empty
 
     Property Plantilla() As String

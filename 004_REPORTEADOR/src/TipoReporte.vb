@@ -117,13 +117,15 @@ Public Class TipoReporte
             Me.Tipo = _View("TIPO")
             ' Each selection replaces any name the user typed with the type's display text.
             Me.txtnombre.Text = Me.cboTipo.Text
+            ' A template (Tipo 3) is imported from its file, which the caller reads from txtArchivo.
+            Me.txtArchivo.Text = CStr(_View("Direccion"))
         End If
     End Sub
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
-        ' OnClosing decides from DialogResult, so it is set before Close.
+        ' Setting DialogResult closes the modal dialog through OnClosing, which keeps it open when
+        ' the data is refused; a Close() after a refusal would close it anyway.
         Me.DialogResult = Windows.Forms.DialogResult.OK
-        Me.Close()
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click

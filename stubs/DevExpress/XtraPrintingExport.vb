@@ -82,7 +82,11 @@ Namespace DevExpress.XtraPrinting
                     Case ".tif", ".tiff"
                         format = ImageFormat.Tiff
                 End Select
-                bmp.Save(path, format)
+                ' Written through the framework's file stream: the native image writer takes the path as
+                ' given, so a backslash path (the program's) would name a file instead of a folder.
+                Using archivo As System.IO.FileStream = System.IO.File.Create(path)
+                    bmp.Save(archivo, format)
+                End Using
             End Using
         End Sub
 

@@ -19,6 +19,8 @@ Friend Class Escritorio
     Public ReadOnly Mensajes As New List(Of String)
     ''' <summary>Picks the answer to a message box from its text; OK when it returns None.</summary>
     Public Responder As Func(Of String, DialogResult) = Function(texto) DialogResult.None
+    ''' <summary>Answers any other modal form the program shows (its own dialogs), on each tick while it is open and no box is. It runs in the box timer's tick, which does not tick again meanwhile: an answer that may open a box is posted with BeginInvoke.</summary>
+    Public Dialogo As Action(Of Form)
     ''' <summary>Stands in for the command line's first argument True (test mode).</summary>
     Public ModoTest As Boolean
     Private falla As Exception
@@ -45,11 +47,17 @@ Friend Class Escritorio
         Dim reloj As New System.Windows.Forms.Timer With {.Interval = 100}
         AddHandler cajas.Tick,
             Sub()
-                For Each caja In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                Dim abiertas = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                For Each caja In abiertas
                     Dim texto As String = CStr(caja.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(caja))
                     Mensajes.Add(texto)
                     Dim respuesta As DialogResult = Responder(texto)
                     caja.DialogResult = If(respuesta = DialogResult.None, DialogResult.OK, respuesta)
+                Next
+                ' A dialog waits while a message box it opened is open.
+                If abiertas.Count > 0 OrElse Dialogo Is Nothing Then Return
+                For Each forma In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.GetType().Name <> "MessageBoxForm").ToList()
+                    Dialogo(forma)
                 Next
             End Sub
         AddHandler reloj.Tick,
