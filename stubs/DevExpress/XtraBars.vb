@@ -451,14 +451,14 @@ Namespace DevExpress.XtraBars.Ribbon
         Private _visible As Boolean = True
 
         Public Sub New()
-            Groups = New RibbonPageGroupCollection(AddressOf OnChanged)
+            Groups = New RibbonCollection(Of RibbonPageGroup)(AddressOf OnChanged)
         End Sub
 
         Friend Event Changed As EventHandler
 
         Public Property Name As String
         Public Property Image As Image
-        Public ReadOnly Property Groups As RibbonPageGroupCollection
+        Public ReadOnly Property Groups As RibbonCollection(Of RibbonPageGroup)
 
         Public Property Text As String
             Get
@@ -485,8 +485,9 @@ Namespace DevExpress.XtraBars.Ribbon
         End Sub
     End Class
 
-    Public Class RibbonPageGroupCollection
-        Inherits System.Collections.ObjectModel.Collection(Of RibbonPageGroup)
+    ''' <summary>The ribbon's pages or a page's groups: every change calls back the owner.</summary>
+    Public Class RibbonCollection(Of T)
+        Inherits System.Collections.ObjectModel.Collection(Of T)
 
         Private ReadOnly _changed As Action
 
@@ -494,13 +495,13 @@ Namespace DevExpress.XtraBars.Ribbon
             _changed = changed
         End Sub
 
-        Public Sub AddRange(groups As RibbonPageGroup())
-            For Each g In groups
-                Add(g)
+        Public Sub AddRange(items As T())
+            For Each i In items
+                Add(i)
             Next
         End Sub
 
-        Protected Overrides Sub InsertItem(index As Integer, item As RibbonPageGroup)
+        Protected Overrides Sub InsertItem(index As Integer, item As T)
             MyBase.InsertItem(index, item)
             _changed()
         End Sub
@@ -510,43 +511,7 @@ Namespace DevExpress.XtraBars.Ribbon
             _changed()
         End Sub
 
-        Protected Overrides Sub SetItem(index As Integer, item As RibbonPageGroup)
-            MyBase.SetItem(index, item)
-            _changed()
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
-            _changed()
-        End Sub
-    End Class
-
-    Public Class RibbonPageCollection
-        Inherits System.Collections.ObjectModel.Collection(Of RibbonPage)
-
-        Private ReadOnly _changed As Action
-
-        Friend Sub New(changed As Action)
-            _changed = changed
-        End Sub
-
-        Public Sub AddRange(pages As RibbonPage())
-            For Each p In pages
-                Add(p)
-            Next
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As RibbonPage)
-            MyBase.InsertItem(index, item)
-            _changed()
-        End Sub
-
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index)
-            _changed()
-        End Sub
-
-        Protected Overrides Sub SetItem(index As Integer, item As RibbonPage)
+        Protected Overrides Sub SetItem(index As Integer, item As T)
             MyBase.SetItem(index, item)
             _changed()
         End Sub
@@ -591,7 +556,7 @@ Namespace DevExpress.XtraBars.Ribbon
         Private ReadOnly _views As New Dictionary(Of BarItem, List(Of Action))
 
         Public Sub New()
-            Pages = New RibbonPageCollection(AddressOf Rebuild)
+            Pages = New RibbonCollection(Of RibbonPage)(AddressOf Rebuild)
             Items = New RibbonBarItems()
             RepositoryItems = New DevExpress.XtraEditors.Repository.RepositoryItemCollection()
             ExpandCollapseItem = New BarButtonItem()
@@ -607,7 +572,7 @@ Namespace DevExpress.XtraBars.Ribbon
             Height = 140
         End Sub
 
-        Public ReadOnly Property Pages As RibbonPageCollection
+        Public ReadOnly Property Pages As RibbonCollection(Of RibbonPage)
         Public ReadOnly Property Items As RibbonBarItems
         Public ReadOnly Property RepositoryItems As DevExpress.XtraEditors.Repository.RepositoryItemCollection
         Public ReadOnly Property ExpandCollapseItem As BarButtonItem
