@@ -18,6 +18,9 @@ Partial Public Class AdminReport
     Private Sub TreeViewBiblioteca_NodeMouseClick(sender As Object, e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles TreeViewBiblioteca.NodeMouseClick
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
+                ' Right-click selects the node under the cursor first, so Visualizar previews
+                ' that formula.
+                TreeViewBiblioteca.SelectedNode = e.Node
                 ContextMenuStrip1.Items.Clear()
                 ContextMenuStrip1.ImageList = ImageListContextMenu
                 Dim p As Point = New Point(e.X, e.Y)

@@ -219,9 +219,9 @@ Public Class ReporteadorAPP
 
             Dim splash As New SplashScreenCubicador
             splash.Show()
-            ' Update paints the splash now, before the main form's constructor runs on this same
-            ' thread.
-            splash.Update()
+            ' DoEvents paints the splash now (Update alone paints nothing under Mono), before the
+            ' main form's constructor runs on this same thread.
+            Application.DoEvents()
 
             mainReportform = New AdminReport
 

@@ -90,7 +90,7 @@ Public Class TipoReporte
 
             If Not String.IsNullOrEmpty(DirPlantillas) AndAlso IO.File.Exists(DirPlantillas) Then
                 _Document.Load(DirPlantillas)
-                Dim _Options As Xml.XmlNodeList = _Document.SelectNodes("/Reportes/Reporte")
+                Dim _Options As Xml.XmlNodeList = _Document.SelectNodes("//Reporte")
                 For Each _Node As Xml.XmlNode In _Options
                     With _Node.Attributes
                         ' Each Reporte element needs a Plantilla attribute, or the exception lands

@@ -82,9 +82,10 @@ Public Module Programa
     Private Sub EscribirIndice()
         Dim estandar = {({"Entidades", "0", "0Entidades.repx"}), ({"Generador SI", "1", "1GeneradorSI.repx"}),
                         ({"Presupuesto", "2", "2Presupuesto.repx"}), ({"Fotográfico", "5", "5Fotografico.repx"})}
-        ' The user's reports start as copies of the templates.
+        ' The user's reports start as copies of the templates; Generador de muros is itself a
+        ' template (Plantilla 1), which the new report dialog lists.
         Dim usuario = {({"Presupuesto resumido", "2", "2Presupuestoresumido.repx", "2Presupuesto.repx"}),
-                       ({"Generador de muros", "1", "1Generadordemuros.repx", "1GeneradorSI.repx"})}
+                       ({"Generador de muros", "1", "1Generadordemuros.repx", "1GeneradorSI.repx", "1"})}
         For Each r In usuario
             File.Copy(Local("Reportes/Estandar/" & r(3)), Local("Reportes/Misreportes/" & r(2)), True)
         Next
@@ -111,7 +112,7 @@ Public Module Programa
             xml.WriteAttributeString("Nombre", r(0))
             xml.WriteAttributeString("Categoria", categoria)
             xml.WriteAttributeString("Archivo", RutaPrograma("Reportes/" & carpeta & "/" & r(2)))
-            xml.WriteAttributeString("Plantilla", "0")
+            xml.WriteAttributeString("Plantilla", If(r.Length > 4, r(4), "0"))
             xml.WriteAttributeString("TipoReporte", r(1))
             xml.WriteEndElement()
         Next

@@ -34,7 +34,7 @@ Public Class ReportesTests
 
     ''' <summary>A right click on the node (which selects the node under it), then a click on an item of the context menu it opens.</summary>
     Private Shared Sub Menu(ByVal v As AdminReport, ByVal nodo As TreeNode, ByVal opcion As String)
-        GetType(TreeView).GetMethod("OnNodeMouseClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(v.TreeViewObras, {New TreeNodeMouseClickEventArgs(nodo, MouseButtons.Right, 1, nodo.Bounds.X + 2, nodo.Bounds.Y + 2)})
+        GetType(TreeView).GetMethod("OnNodeMouseClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(nodo.TreeView, {New TreeNodeMouseClickEventArgs(nodo, MouseButtons.Right, 1, nodo.Bounds.X + 2, nodo.Bounds.Y + 2)})
         Dim item = v.ContextMenuStrip1.Items.Cast(Of ToolStripItem)().Single(Function(i) i.Text = opcion)
         GetType(ToolStrip).GetMethod("OnItemClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(v.ContextMenuStrip1, {New ToolStripItemClickedEventArgs(item)})
         v.ContextMenuStrip1.Close()
@@ -252,7 +252,7 @@ Public Class ReportesTests
         Return Regex.Matches(File.ReadAllText(archivo), "<Control Type=""\w+"" Name=""([^""]*)""").Cast(Of Match)().Select(Function(m) m.Groups(1).Value).ToArray()
     End Function
 
-    ''' <summary>With a template report in the index (Plantilla 1, at its root) that the type dialog lists.</summary>
+    ''' <summary>With a template report (Plantilla 1) in a folder of the index, beside the demo's, that the type dialog lists.</summary>
     <Theory>
     <InlineData("Entidad", "0", "Estandar/0Entidades.repx")>
     <InlineData("Generador", "1", "Estandar/1GeneradorSI.repx")>
@@ -262,7 +262,7 @@ Public Class ReportesTests
     Public Sub NewReportStartsFromItsTemplate(ByVal tipo As String, ByVal prefijo As String, ByVal plantilla As String)
         Dim demo As New Instalacion()
         Dim indice = XDocument.Load(demo.Ruta("Reportes/CubiCADor.xml"))
-        indice.Root.Add(<Reporte Nombre="Plantilla de muros" Categoria="Usuario" Archivo=<%= demo.Ruta("Reportes/Misreportes/1Generadordemuros.repx").Replace("/", "\") %> Plantilla="1" TipoReporte="1"/>)
+        indice.Descendants("Carpeta").Single(Function(c) c.@Nombre = "Mis reportes").Add(<Reporte Nombre="Plantilla de muros" Categoria="Usuario" Archivo=<%= demo.Ruta("Reportes/Misreportes/1Generadordemuros.repx").Replace("/", "\") %> Plantilla="1" TipoReporte="1"/>)
         indice.Save(demo.Ruta("Reportes/CubiCADor.xml"))
         Dim lista As String() = Nothing
         Dim escritorio = NuevoReporte(Sub(v)
@@ -274,7 +274,7 @@ Public Class ReportesTests
                                           Elegir(d, tipo, "Mi reporte ñ")
                                       End Sub)
         Assert.Empty(escritorio.Mensajes)
-        Assert.Equal({"Presupuesto", "Generador", "Entidad", "Fotografico", "Plantilla de muros"}, lista)
+        Assert.Equal({"Presupuesto", "Generador", "Entidad", "Fotografico", "Generador de muros", "Plantilla de muros"}, lista)
         Dim archivo = demo.Ruta("Reportes/Misreportes/" & prefijo & "Mireporten.repx")
         Assert.Equal(Controles(demo.Ruta("Reportes/" & plantilla)), Controles(archivo))
         Dim reporte = XDocument.Load(demo.Ruta("Reportes/CubiCADor.xml")).Descendants("Reporte").Single(Function(r) r.@Nombre = "Mi reporte ñ")
@@ -315,6 +315,11 @@ Public Class ReportesTests
                                 Dim texto = Paginas(v)
                                 Assert.Contains("L*A*E", texto)
                                 Assert.DoesNotContain("L*H", texto)
+                                ' The context menu of another formula, right-clicked while this one is selected.
+                                Menu(v, v.TreeViewBiblioteca.Nodes.Find("12", True).Single(), "Visualizar")
+                                texto = Paginas(v)
+                                Assert.Contains("L*H", texto)
+                                Assert.DoesNotContain("L*A*E", texto)
                             End Sub)
         Assert.Empty(escritorio.Mensajes)
     End Sub
