@@ -253,9 +253,9 @@ Partial Public Class AdminReport
     Private Function ModificarNombreNodoTree(ByVal nodo As TreeNode, ByVal nuevoNombre As String) As Boolean
         Try
             ' The root, the first child folder and that folder's reports can never be renamed. A
-            ' Nothing or empty label is rejected too. WinForms passes Nothing as the label when
+            ' Nothing, empty or blank label is rejected too. WinForms passes Nothing as the label when
             ' the user leaves the edit unchanged.
-            If Object.ReferenceEquals(nodo, TreeViewObras.Nodes(0)) OrElse Object.ReferenceEquals(nodo, TreeViewObras.Nodes(0).Nodes(0)) OrElse TreeViewObras.Nodes(0).Nodes(0).Nodes.Contains(nodo) OrElse ReporteadorAPP.IsNullValue(nuevoNombre) OrElse String.IsNullOrEmpty(nuevoNombre) Then
+            If Object.ReferenceEquals(nodo, TreeViewObras.Nodes(0)) OrElse Object.ReferenceEquals(nodo, TreeViewObras.Nodes(0).Nodes(0)) OrElse TreeViewObras.Nodes(0).Nodes(0).Nodes.Contains(nodo) OrElse ReporteadorAPP.IsNullValue(nuevoNombre) OrElse String.IsNullOrWhiteSpace(nuevoNombre) Then
                 Return False
             End If
 
@@ -310,6 +310,7 @@ Partial Public Class AdminReport
 
                     Next
                 Catch
+                    Return False
                 End Try
             ElseIf nodoedit.Tag.GetType().IsAssignableFrom(GetType(ReporteCubicador)) Then
                 Dim reporteSeleccionado As ReporteCubicador = CType(nodoedit.Tag, ReporteCubicador)
@@ -327,6 +328,7 @@ Partial Public Class AdminReport
                                                       direccionNueva.Substring(direccionNueva.LastIndexOf("\"c) + 1))
                     reporteSeleccionado.Archivo = direccionNueva
                 Catch ex As Exception
+                    Return False
                 End Try
                 reporteSeleccionado.Archivo = direccionNueva
                 reporteSeleccionado.Nombre = nuevoNombre

@@ -192,6 +192,22 @@ Public Class ArbolTests
     End Sub
 
     <Theory>
+    <InlineData(Obra, "Obra B", "Reportes/Misreportes/ObraB")>
+    <InlineData(Mis & "/Generador de muros", "Muros", "Reportes/Misreportes/1Muros.repx")>
+    Public Sub RenameOntoTakenNameKeepsNameAndPath(ByVal ruta As String, ByVal nuevo As String, ByVal ocupado As String)
+        Dim demo = Instalar()
+        If ocupado.EndsWith(".repx") Then File.WriteAllText(demo.Ruta(ocupado), "") Else Directory.CreateDirectory(demo.Ruta(ocupado))
+        Correr(Sub(v)
+                   Dim n = Seleccionar(v, ruta)
+                   Dim antes = {n.Text, Camino(n)}
+                   n.BeginEdit()
+                   Escribir(v, nuevo)
+                   Assert.Equal(antes, {n.Text, Camino(n)})
+                   Coinciden(v, demo)
+               End Sub)
+    End Sub
+
+    <Theory>
     <InlineData("Reportes", "Crear Carpeta")>
     <InlineData("Reportes/Estandar", "")>
     <InlineData("Reportes/Estandar/Entidades", "Visualizar,Copiar")>
