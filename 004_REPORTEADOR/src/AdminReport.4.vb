@@ -87,7 +87,7 @@ Partial Public Class AdminReport
         Dim rc As ReporteCubicador
         Dim Titulo As String = String.Empty
         ' Only AutoHide counts as inactive. Visible and Hidden both make this panel the source.
-        ' The library panel is tested first, so the explorer branch runs only while the library
+        ' The library panel is tested first, so the project reports branch runs only while the library
         ' panel is AutoHide.
         If PanelBibliotecaReportes.Visibility = DockVisibility.Visible OrElse PanelBibliotecaReportes.Visibility = DockVisibility.Hidden Then
             Dim selectedNode As TreeNode = TreeViewBiblioteca.SelectedNode
@@ -123,7 +123,7 @@ Partial Public Class AdminReport
                 selectedNode.SelectedImageIndex = 8
                 selectedNode.ImageIndex = 8
             End If
-        ElseIf PanelExploradorReportes.Visibility = DockVisibility.Visible OrElse PanelExploradorReportes.Visibility = DockVisibility.Hidden Then
+        ElseIf PanelReportesPorObra.Visibility = DockVisibility.Visible OrElse PanelReportesPorObra.Visibility = DockVisibility.Hidden Then
             Dim selectedNode As TreeNode = TreeViewObras.SelectedNode
             If Not selectedNode Is Nothing AndAlso selectedNode.Tag.GetType.IsAssignableFrom(GetType(ReporteCubicador)) Then
                 Try
@@ -424,7 +424,7 @@ Partial Public Class AdminReport
 
     Private Sub verDiseñoDiseño()
         DesignRibbonController.XRDesignPanel.ExecCommand(ReportCommand.ShowDesignerTab)
-        GrupoHerramientas.Visible = False
+        GrupoHerramientas.Visible = True
         ' The replacement adds a leading space, for example "Reporte - Vista Previa" becomes
         ' "Reporte -  Vista Diseño". "Vista Diseño" still matches for the reverse swap.
         Me.PanelReportContentEx.Text = PanelReportContentEx.Text.Replace("Vista Previa", " Vista Diseño")

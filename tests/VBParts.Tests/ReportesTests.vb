@@ -81,6 +81,7 @@ Public Class ReportesTests
     <InlineData("doble clic")>
     <InlineData("Visualizar")>
     <InlineData("menu")>
+    <InlineData("Visualizar, explorador oculto")>
     Public Sub PreviewShowsScenarioDataAndCloses(ByVal como As String)
         Dim demo As New Instalacion()
         Dim escritorio As New Escritorio()
@@ -89,8 +90,10 @@ Public Class ReportesTests
                                 v.TreeViewObras.SelectedNode = Nodo(v, Resumido)
                                 Select Case como
                                     Case "doble clic" : DobleClic(v, Resumido)
-                                    Case "Visualizar" : v.VisualizarBarButton.PerformClick()
-                                    Case Else : Menu(v, Nodo(v, Resumido), "Visualizar")
+                                    Case "menu" : Menu(v, Nodo(v, Resumido), "Visualizar")
+                                    Case Else
+                                        If como <> "Visualizar" Then v.ViewExplorerReportBtn.PerformClick()
+                                        v.VisualizarBarButton.PerformClick()
                                 End Select
                                 Assert.Same(v.PreviewRibbonPage, v.RibbonControl.SelectedPage)
                                 Dim texto = Paginas(v)
@@ -175,6 +178,7 @@ Public Class ReportesTests
                                 Assert.NotEmpty(v.DesignRibbonController.XRDesignPanel.Report.PrintingSystem.Pages)
                                 v.DiseñoDiseño.PerformClick()
                                 Assert.EndsWith("Vista Diseño", v.PanelReportContentEx.Text)
+                                Assert.True(v.GrupoHerramientas.Visible)
                                 Assert.False(v.VisualizarDiseño.Checked)
                             End Sub)
         Assert.Empty(escritorio.Mensajes)
