@@ -195,30 +195,33 @@ Partial Public Class AdminReport
     Private Sub ConfigurarObraActual()
         Dim conn As DbConnection = Me.AdministradorConexciones.ObtenerConexionObra()
 
-        conn.Open()
+        Try
+            conn.Open()
 
-        ReporteadorAPP.AsignarNombreProyectoActual(conn)
+            ReporteadorAPP.AsignarNombreProyectoActual(conn)
 
-        ' The path is built the same way as the PLANOS iddwg values, so it can match the combo's
-        ' SelectedValue. Example: "C:\Q" and "P1" give "C:\Q\P1".
-        Dim folderNombreProyecto As String = String.Format("{0}{2}{1}", ReporteadorAPP.ObtenerRutaCuantificaciones(), ReporteadorAPP.NombreProyectoActual, IO.Path.DirectorySeparatorChar)
+            ' The path is built the same way as the PLANOS iddwg values, so it can match the combo's
+            ' SelectedValue. Example: "C:\Q" and "P1" give "C:\Q\P1".
+            Dim folderNombreProyecto As String = String.Format("{0}{2}{1}", ReporteadorAPP.ObtenerRutaCuantificaciones(), ReporteadorAPP.NombreProyectoActual, IO.Path.DirectorySeparatorChar)
 
-        If Not String.IsNullOrEmpty(folderNombreProyecto) AndAlso IO.Directory.Exists(folderNombreProyecto) Then
-            cboObras.SelectedValue = CType(folderNombreProyecto, String)
-        Else
-            ' When the current project has no folder, the first listed folder is selected. With no
-            ' folders, nothing is selected.
-            If DataSet1.PLANOS.Rows.Count > 0 Then
-                cboObras.SelectedValue = DataSet1.PLANOS.Rows(0)("iddwg")
+            If Not String.IsNullOrEmpty(folderNombreProyecto) AndAlso IO.Directory.Exists(folderNombreProyecto) Then
+                cboObras.SelectedValue = CType(folderNombreProyecto, String)
+            Else
+                ' When the current project has no folder, the first listed folder is selected. With no
+                ' folders, nothing is selected.
+                If DataSet1.PLANOS.Rows.Count > 0 Then
+                    cboObras.SelectedValue = DataSet1.PLANOS.Rows(0)("iddwg")
+                End If
             End If
-        End If
 
-        ' This uses the connection opened above, which is closed only after the library tree is
-        ' built.
-        ConfigurarArbolBiblioteca(conn)
+            ' This uses the connection opened above, which is closed only after the library tree is
+            ' built.
+            ConfigurarArbolBiblioteca(conn)
 
-        conn.Close()
-        conn.Dispose()
+        Finally
+            conn.Close()
+            conn.Dispose()
+        End Try
     End Sub
 
     Private Sub ConfigurarArbolBiblioteca(ByVal conn As DbConnection)
@@ -453,6 +456,7 @@ Partial Public Class AdminReport
                                         Reporte = XtraReport.FromFile(direccionReporte, True)
                                     Else
                                         MessageBox.Show("No se encontro la plantilla seleccionada.", "Nuevo Reporte", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                        Exit Sub
                                     End If
                                     Reporte.Name = nombrer
                                     reporteNuevo.TipoReporte = "0"
@@ -465,6 +469,7 @@ Partial Public Class AdminReport
                                         Reporte = XtraReport.FromFile(direccionReporte, True)
                                     Else
                                         MessageBox.Show("No se encontro la plantilla seleccionada.", "Nuevo Reporte", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                        Exit Sub
                                     End If
                                     Reporte.DataSource = ReporteConceptoDataset1
                                     Reporte.Name = nombrer
@@ -477,6 +482,7 @@ Partial Public Class AdminReport
                                         Reporte = XtraReport.FromFile(direccionReporte, True)
                                     Else
                                         MessageBox.Show("No se encontro la plantilla seleccionada.", "Nuevo Reporte", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                        Exit Sub
                                     End If
                                     Reporte.DataSource = ReportePresupuestoDataset1
                                     Reporte.Name = nombrer
@@ -497,7 +503,7 @@ Partial Public Class AdminReport
                                         Reporte = XtraReport.FromFile(direccionReporte, True)
                                     Else
                                         MessageBox.Show("No se encontro la plantilla seleccionada.", "Nuevo Reporte", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                                        Reporte.DataSource = ReporteFotograficoDataset1
+                                        Exit Sub
                                     End If
 
                                     Reporte.DataSource = ReporteFotograficoDataset1

@@ -286,8 +286,9 @@ Public Class ReportesTests
     End Sub
 
     <Fact>
-    Public Sub NewReportRefusesEmptyNameAndExistingFile()
+    Public Sub NewReportRefusesEmptyNameExistingFileAndMissingTemplate()
         Dim demo As New Instalacion()
+        File.Delete(demo.Ruta("Reportes/Estandar/2Presupuesto.repx"))
         Dim dialogos As New HashSet(Of Form)
         Dim escritorio = NuevoReporte(Sub(v) Assert.Equal(2, Nodo(v, "Mis reportes").Nodes.Count),
                                       Sub(d)
@@ -300,10 +301,10 @@ Public Class ReportesTests
                                       End Sub,
                                       Sub(d)
                                           dialogos.Add(d)
-                                          d.btnCancel.PerformClick()
+                                          Elegir(d, "Presupuesto", "Otro")
                                       End Sub)
-        Assert.Equal({"Indique un nombre para el Reporte.", "Ya existe el reporte:" & demo.Ruta(ArchivoResumido).Replace("/", "\")}, escritorio.Mensajes)
-        ' The refused name keeps the dialog open; the existing file opens it again.
+        Assert.Equal({"Indique un nombre para el Reporte.", "Ya existe el reporte:" & demo.Ruta(ArchivoResumido).Replace("/", "\"), "No se encontro la plantilla seleccionada."}, escritorio.Mensajes)
+        ' The refused name keeps the dialog open; the existing file opens it again; the missing template ends the creation.
         Assert.Equal(2, dialogos.Count)
     End Sub
 
