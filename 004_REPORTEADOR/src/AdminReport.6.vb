@@ -176,6 +176,7 @@ Partial Public Class AdminReport
         ' Runs only after a tree change has set this flag. The flag is cleared only after a
         ' successful close, so a failed write leaves it set.
         If actxmlObras Then
+            Dim xml As System.Xml.XmlTextWriter = Nothing
             Try
                 Dim nombreCarpeta As String = String.Empty
                 Dim direccion As String = String.Empty
@@ -187,11 +188,18 @@ Partial Public Class AdminReport
                 ' The whole file is rewritten from the current tree on every call; nothing already
                 ' on disk is merged in.
                 Dim rutaXml As String = String.Format("{0}\CubiCADor.xml", ReporteadorAPP.RutaReporteador)
-                Dim xml As New System.Xml.XmlTextWriter(rutaXml, System.Text.Encoding.UTF8)
+                xml = New System.Xml.XmlTextWriter(rutaXml, System.Text.Encoding.UTF8)
                 xml.Formatting = System.Xml.Formatting.Indented
                 xml.WriteStartDocument()
                 xml.WriteStartElement("Reportes")
                 For Each nodo As TreeNode In tree.Nodes
+                    nombreCarpeta = String.Empty
+                    direccion = String.Empty
+                    nombreReporte = String.Empty
+                    categoria = String.Empty
+                    archivo = String.Empty
+                    plantilla = 0
+                    tipo = String.Empty
                     If nodo.Tag.GetType.IsAssignableFrom(GetType(CarpetaCubicador)) Then
                         Dim carpeta As CarpetaCubicador = CType(nodo.Tag, CarpetaCubicador)
                         xml.WriteStartElement("Carpeta")
@@ -241,7 +249,7 @@ Partial Public Class AdminReport
                 xml.Close()
                 actxmlObras = False
             Catch ex As Exception
-
+                If xml IsNot Nothing Then xml.Close()
             End Try
         End If
     End Sub
@@ -258,6 +266,13 @@ Partial Public Class AdminReport
         Dim archivo As String = String.Empty
         Dim tipo As String = String.Empty
         For Each nodoHijo As TreeNode In nodo.Nodes
+            nombreCarpeta = String.Empty
+            direccion = String.Empty
+            nombreReporte = String.Empty
+            plantilla = String.Empty
+            categoria = String.Empty
+            archivo = String.Empty
+            tipo = String.Empty
             If nodoHijo.Tag.GetType.IsAssignableFrom(GetType(CarpetaCubicador)) Then
                 Dim carpeta As CarpetaCubicador = CType(nodoHijo.Tag, CarpetaCubicador)
                 xml.WriteStartElement("Carpeta")
@@ -504,7 +519,7 @@ Partial Public Class AdminReport
                 Case 7
                     ext = ".csv"
                 Case 8
-                    ext = ".text"
+                    ext = ".txt"
                 Case 9
                     ext = ".jpg"
             End Select

@@ -305,6 +305,12 @@ Public Class ArbolTests
     <Fact>
     Public Sub RestartShowsEveryChange()
         Dim demo = Instalar()
+        ' A report with no type after one with a type, in one folder.
+        Dim sinTipo = demo.Ruta("Reportes/Misreportes/ObraA/Detalle/Sintipo.repx")
+        File.Copy(demo.Ruta("Reportes/Misreportes/ObraA/Detalle/1Muros.repx"), sinTipo)
+        Dim indice = XDocument.Load(demo.Ruta("Reportes/CubiCADor.xml"))
+        indice.Descendants("Carpeta").Single(Function(c) c.@Nombre = "Detalle").Add(<Reporte Nombre="Sin tipo" Categoria="Usuario" Archivo=<%= sinTipo.Replace("/", "\") %> Plantilla="0" TipoReporte=""/>)
+        indice.Save(demo.Ruta("Reportes/CubiCADor.xml"))
         Dim despues As List(Of String) = Nothing
         Correr(Sub(v)
                    Seleccionar(v, Obra & "/Detalle")

@@ -400,7 +400,7 @@ Public Class ReportesTests
     <InlineData("cmdEnviarXLS", ".xls")>
     <InlineData("cmdEnviarXLSX", ".xlsx")>
     <InlineData("cmdEnviarCSV", ".csv")>
-    <InlineData("cmdEnviarTxt", ".text")>
+    <InlineData("cmdEnviarTxt", ".txt")>
     <InlineData("cmdEnviarImagen", ".jpg")>
     Public Sub SendHandsExportedFileToMailClient(ByVal boton As String, ByVal extension As String)
         Dim demo As New Instalacion()
