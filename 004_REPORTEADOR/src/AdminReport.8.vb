@@ -31,7 +31,7 @@ Partial Public Class AdminReport
     Private Sub cboObras_ValueChanged(sender As Object, e As EventArgs) Handles cboObras.SelectedValueChanged
         Dim fila As DataRow
         Dim valor As String
-        Dim conex As System.Data.Common.DbConnection
+        Dim conex As System.Data.Common.DbConnection = Nothing
         Dim adaptadorDatos As System.Data.Common.DbDataAdapter
         Dim tablaCatalogos As DataTable
 
@@ -104,7 +104,9 @@ Partial Public Class AdminReport
             cboCatalogo.DisplayMember = "nomcat"
 
         Catch ex As Exception
-
+            If conex IsNot Nothing Then conex.Dispose()
+            DesactivarBotones(False)
+            MessageBox.Show(ex.Message, "Consulta de Obras", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
