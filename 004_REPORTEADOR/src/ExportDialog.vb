@@ -16,7 +16,7 @@ Public Class ExportDialog
             Return False
         End If
 
-        If String.IsNullOrEmpty(editnombre.Text) Then
+        If String.IsNullOrWhiteSpace(editnombre.Text) Then
             MessageBox.Show("Escribe un nombre para el reporte", "Exportar Reporte", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             editnombre.Focus()
             Return False
@@ -34,8 +34,7 @@ Public Class ExportDialog
     Private Sub btnOk_Click(sender As Object, e As EventArgs) Handles btnOk.Click
         Dim salida As Boolean = validateData()
         If (salida) Then
-            ' Validation looks at the untrimmed text, so a name of only spaces arrives here as an
-            ' empty string.
+            ' Validation rejects a name of only spaces, so the trimmed name is never empty.
             Dim sal As Boolean = ExportarReporte(editnombre.Text.Trim, EditDirectorio.Text.Trim)
             If sal Then
                 Me.Close()
@@ -79,7 +78,7 @@ Public Class ExportDialog
                     d = getDir(d, nombre, ".csv")
                     reporte.ExportToCsv(d)
                 Case 8
-                    d = getDir(d, nombre, ".text")
+                    d = getDir(d, nombre, ".txt")
                     reporte.ExportToText(d)
                 Case 9
                     d = getDir(d, nombre, ".jpg")

@@ -343,7 +343,7 @@ Public Class ReportesTests
     <InlineData("cmdExportarXLS", ".xls")>
     <InlineData("cmdExportarXLSX", ".xlsx")>
     <InlineData("cmdExportarCSV", ".csv")>
-    <InlineData("cmdExportarTXT", ".text")>
+    <InlineData("cmdExportarTXT", ".txt")>
     <InlineData("cmdExportarImagen", ".jpg")>
     Public Sub ExportWritesFileAndOpensIt(ByVal boton As String, ByVal extension As String)
         Dim demo As New Instalacion()
@@ -387,9 +387,9 @@ Public Class ReportesTests
                 d.editnombre.Text = nombre
                 d.btnOk.PerformClick()
             End Sub)
-        Dim escritorio = Responder(llenar("", "Mi reporte"), llenar(demo.Carpeta, ""), llenar(falta, "Mi reporte"), Sub(d) d.btnCancelar.PerformClick())
+        Dim escritorio = Responder(llenar("", "Mi reporte"), llenar(demo.Carpeta, ""), llenar(demo.Carpeta, "   "), llenar(falta, "Mi reporte"), Sub(d) d.btnCancelar.PerformClick())
         escritorio.Ejecutar(Sub(v) PrevisualizarYPulsar(v, "cmdExportarPDF"))
-        Assert.Equal({"Elige un directorio válido", "Escribe un nombre para el reporte", "El directorio " & falta & vbCrLf & "No existe. Elige un directorio válido."}, escritorio.Mensajes)
+        Assert.Equal({"Elige un directorio válido", "Escribe un nombre para el reporte", "Escribe un nombre para el reporte", "El directorio " & falta & vbCrLf & "No existe. Elige un directorio válido."}, escritorio.Mensajes)
         Assert.Empty(Directory.GetFiles(demo.Carpeta, "Mi reporte*", SearchOption.AllDirectories))
     End Sub
 
