@@ -64,15 +64,15 @@ Public Class ReporteCubicador
             ' The layout is read once and cached, so changing Archivo afterwards does not reload
             ' it.
             If sReporte Is Nothing Then
-                ' With no file name or no file on disk this returns Nothing, and the check repeats
-                ' on each read.
+                ' With no file name, no file on disk or a file that does not load this returns
+                ' Nothing, and the check repeats on each read.
                 If Not String.IsNullOrEmpty(Archivo) AndAlso IO.File.Exists(Archivo) Then
                     Try
                         sReporte = New DevExpress.XtraReports.UI.XtraReport
                         ' Load errors are swallowed here, so callers get no exception.
                         sReporte = DevExpress.XtraReports.UI.XtraReport.FromFile(Archivo, True)
                     Catch ex As Exception
-
+                        sReporte = Nothing
                     End Try
                 End If
             End If
