@@ -46,7 +46,7 @@ Public Class TipoReporte
 
     Private Function validateData() As Boolean
 
-        If String.IsNullOrEmpty(txtnombre.Text) Then
+        If String.IsNullOrWhiteSpace(txtnombre.Text) Then
             MessageBox.Show("Indique un nombre para el Reporte.", "Nuevo Reporte", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Me.txtnombre.Focus()
             Return False
@@ -93,10 +93,9 @@ Public Class TipoReporte
                 Dim _Options As Xml.XmlNodeList = _Document.SelectNodes("//Reporte")
                 For Each _Node As Xml.XmlNode In _Options
                     With _Node.Attributes
-                        ' Each Reporte element needs a Plantilla attribute, or the exception lands
-                        ' in the catch and the list stays unbound. Only entries with Plantilla "1"
-                        ' are added, as Tipo 3.
-                        If Not String.IsNullOrEmpty(.GetNamedItem("Plantilla").Value) Then
+                        ' Reporte elements without a Plantilla attribute are skipped. Only entries
+                        ' with Plantilla "1" are added, as Tipo 3.
+                        If .GetNamedItem("Plantilla") IsNot Nothing AndAlso Not String.IsNullOrEmpty(.GetNamedItem("Plantilla").Value) Then
                             If .GetNamedItem("Plantilla").Value = "1" Then
                                 _Tbl.Rows.Add(.GetNamedItem("Nombre").Value, .GetNamedItem("Archivo").Value, "3")
                             End If

@@ -267,6 +267,8 @@ Public Class ReportesTests
         Dim demo As New Instalacion()
         Dim indice = XDocument.Load(demo.Ruta("Reportes/CubiCADor.xml"))
         indice.Descendants("Carpeta").Single(Function(c) c.@Nombre = "Mis reportes").Add(<Reporte Nombre="Plantilla de muros" Categoria="Usuario" Archivo=<%= demo.Ruta("Reportes/Misreportes/1Generadordemuros.repx").Replace("/", "\") %> Plantilla="1" TipoReporte="1"/>)
+        ' An entry without Plantilla is no template.
+        indice.Descendants("Reporte").Single(Function(r) r.@Nombre = "Presupuesto resumido").Attribute("Plantilla").Remove()
         indice.Save(demo.Ruta("Reportes/CubiCADor.xml"))
         Dim lista As String() = Nothing
         Dim escritorio = NuevoReporte(Sub(v)
