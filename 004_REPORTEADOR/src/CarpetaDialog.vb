@@ -1,6 +1,6 @@
 Public Class CarpetaDialog
     ''' <summary>
-    ''' Stays empty unless the dialog closes with OK and a non-empty name.
+    ''' Stays empty unless the dialog closes with OK and a non-blank name.
     ''' </summary>
     Public nom As String = String.Empty
 
@@ -20,7 +20,7 @@ Public Class CarpetaDialog
     End Sub
 
     Protected Function validateData() As Boolean
-        If String.IsNullOrEmpty(Me.txtNombre.Text) Then
+        If String.IsNullOrWhiteSpace(Me.txtNombre.Text) Then
             MessageBox.Show("Esciba un nombre para la carpeta.", "Nueva Carpeta", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             txtNombre.Focus()
             Return False

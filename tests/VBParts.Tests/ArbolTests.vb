@@ -140,8 +140,8 @@ Public Class ArbolTests
                                     If porMenu Then Elegir(v, padre, "Crear Carpeta") Else v.CrearCarpeta.PerformClick()
                                     Assert.EndsWith(carpeta, Camino(Nodo(v, padre & "/Año pasado")))
                                     Coinciden(v, demo)
-                                End Sub, "", "Año pasado")
-        Assert.Equal({"Esciba un nombre para la carpeta."}, escritorio.Mensajes)
+                                End Sub, "", "   ", "Año pasado")
+        Assert.Equal({"Esciba un nombre para la carpeta.", "Esciba un nombre para la carpeta."}, escritorio.Mensajes)
     End Sub
 
     <Theory>
