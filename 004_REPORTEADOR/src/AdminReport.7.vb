@@ -157,7 +157,7 @@ Partial Public Class AdminReport
                 Dim adap As DbDataAdapter = Nothing
                 Dim adapO As DbDataAdapter = Nothing
 
-                Dim nombreHPTabla As String = String.Empty
+                Dim consulta As String = String.Empty
                 Dim cadenaConexion As String = ConnexionString(ruta, True)
 
                 conn = AdministradorConexciones.ObtenerConexion(cadenaConexion)
@@ -172,11 +172,11 @@ Partial Public Class AdminReport
                 ReportePresupuestoDataset1.HP.Rows.Clear()
                 ReporteFotograficoDataset1.HP.Rows.Clear()
 
-                nombreHPTabla = String.Empty
+                consulta = String.Empty
                 ' For idCat 3 and idEsc 2 this reads table [HP3-2]; the brackets are needed
                 ' because the name contains a hyphen.
-                nombreHPTabla = String.Format("SELECT * FROM [HP{0}-{1}]", idCat, idesc)
-                adap = GetAdapter(conn, nombreHPTabla)
+                consulta = String.Format("SELECT * FROM [HP{0}-{1}]", idCat, idesc)
+                adap = GetAdapter(conn, consulta)
 
                 ' All three HP tables get the full table here. FiltrarSeleccionados runs on that
                 ' state, before the concept and photo tables are reloaded below.
@@ -203,7 +203,7 @@ Partial Public Class AdminReport
                 adap.Fill(ReportePresupuestoDataset1.CONFIGURACION)
                 adap.Fill(ReporteFotograficoDataset1.CONFIGURACION)
 
-                adapO = GetAdapter(conn, nombreHPTabla)
+                adapO = GetAdapter(conn, consulta)
 
                 adapO.Fill(ReporteConceptoDataset1.HP)
 
@@ -211,13 +211,13 @@ Partial Public Class AdminReport
                 ' gets the first PATHIMAGEN found in FORMULAS for its IDUNI, or null when there is
                 ' none.
                 Dim nombreTabla As String = String.Format("[HP{0}-{1}]", idCat, idesc)
-                nombreHPTabla = "SELECT "
-                nombreHPTabla &= nombreTabla & ".*, "
-                nombreHPTabla &= " (SELECT TOP 1 PATHIMAGEN FROM FORMULAS WHERE IDCON=" & nombreTabla & ".IDUNI) AS pathImagen"
-                nombreHPTabla &= " FROM "
-                nombreHPTabla &= nombreTabla
-                nombreHPTabla &= " WHERE TIPO = '" & REPORTEADOR.Tipo.Titulo & "'"
-                adapO = GetAdapter(conn, nombreHPTabla)
+                consulta = "SELECT "
+                consulta &= nombreTabla & ".*, "
+                consulta &= " (SELECT TOP 1 PATHIMAGEN FROM FORMULAS WHERE IDCON=" & nombreTabla & ".IDUNI) AS pathImagen"
+                consulta &= " FROM "
+                consulta &= nombreTabla
+                consulta &= " WHERE TIPO = '" & REPORTEADOR.Tipo.Titulo & "'"
+                adapO = GetAdapter(conn, consulta)
                 ReporteConceptoDataset1.HP.Rows.Clear()
                 adapO.Fill(ReporteConceptoDataset1.HP)
                 'Seleccionamos los conceptos incluidos en el reporte de reporte fotografico
@@ -225,15 +225,15 @@ Partial Public Class AdminReport
                 ' This extends the WHERE of the concept query, so the photo report gets the same
                 ' title rows, limited to concepts with at least one CONCEPTO photo in REPFOT for
                 ' this catalogue. Editing the query above changes this one too.
-                nombreHPTabla = nombreHPTabla & " and (SELECT count(idcat) FROM REPFOT WHERE IDCAT='" & idCat & "' and HANDLE = 'CONCEPTO' and IDCON =" & nombreTabla & ".[IDUNI]) > 0"
-                adapO = GetAdapter(conn, nombreHPTabla)
+                consulta = consulta & " and (SELECT count(idcat) FROM REPFOT WHERE IDCAT='" & idCat & "' and HANDLE = 'CONCEPTO' and IDCON =" & nombreTabla & ".[IDUNI]) > 0"
+                adapO = GetAdapter(conn, consulta)
                 adapO.Fill(ReporteFotograficoDataset1.HP)
 
                 'Consulta el Generador
-                nombreHPTabla = "SELECT * FROM GENERADO WHERE "
-                nombreHPTabla &= " idcat='" & idCat & "'"
-                nombreHPTabla &= " and idesc='" & idesc & "'"
-                adapO = GetAdapter(conn, nombreHPTabla)
+                consulta = "SELECT * FROM GENERADO WHERE "
+                consulta &= " idcat='" & idCat & "'"
+                consulta &= " and idesc='" & idesc & "'"
+                adapO = GetAdapter(conn, consulta)
 
                 ReporteConceptoDataset1.GENERADOR.Rows.Clear()
                 ReporteFotograficoDataset1.GENERADOR.Rows.Clear()
@@ -244,8 +244,8 @@ Partial Public Class AdminReport
                 Try
                     ' A failure reading REPFOT is ignored, so the data already loaded stays and
                     ' the connection is still closed.
-                    nombreHPTabla = "SELECT * FROM REPFOT WHERE IDCAT='" & idCat & "'and HANDLE='CONCEPTO' ORDER BY IDFOTO ASC"
-                    adapO = GetAdapter(conn, nombreHPTabla)
+                    consulta = "SELECT * FROM REPFOT WHERE IDCAT='" & idCat & "'and HANDLE='CONCEPTO' ORDER BY IDFOTO ASC"
+                    adapO = GetAdapter(conn, consulta)
                     ReporteFotograficoDataset1.REPFOT.Rows.Clear()
                     adapO.Fill(ReporteFotograficoDataset1.REPFOT)
                 Catch ex As Exception
@@ -390,12 +390,12 @@ Partial Public Class AdminReport
     ''' </summary>
     Private Function GenerarPathDB() As String
         If Not IsNullValue(Me.cboObras.SelectedItem) AndAlso Not IsNullValue(Me.cboCatalogo.SelectedItem) Then
-            Dim rowist As DataRow = DirectCast(cboObras.SelectedItem, DataRowView).Row
+            Dim rowObra As DataRow = DirectCast(cboObras.SelectedItem, DataRowView).Row
             Dim rowcat As DataRow = DirectCast(cboCatalogo.SelectedItem, DataRowView).Row
-            If Not IsNullValue(rowist) AndAlso Not IsNullValue(rowist!iddwg) AndAlso Not IsNullValue(rowcat) AndAlso Not IsNullValue(rowcat!idcat) Then
-                Dim ConnName As String = String.Format("{0}", rowist!iddwg)
+            If Not IsNullValue(rowObra) AndAlso Not IsNullValue(rowObra!iddwg) AndAlso Not IsNullValue(rowcat) AndAlso Not IsNullValue(rowcat!idcat) Then
+                Dim pathBD As String = String.Format("{0}", rowObra!iddwg)
                 connValida = True
-                Return ConnName
+                Return pathBD
             End If
         End If
         Return String.Empty
@@ -532,11 +532,11 @@ Partial Public Class AdminReport
                 connValida = False
                 Dim pathBD As String = GenerarPathDB()
                 If connValida Then
-                    Dim pathTemp As String = ConnexionString(pathBD, True)
+                    Dim cadenaConexion As String = ConnexionString(pathBD, True)
                     ' fillDataset opens and closes its own connection. FillGenerador then runs on
                     ' a second one and overwrites the GENERADOR rows that fillDataset loaded.
                     fillDataset(pathBD, CInt(rowEsc!idcat), CInt(rowEsc!idesc))
-                    Dim conn As DbConnection = AdministradorConexciones.ObtenerConexion(pathTemp)
+                    Dim conn As DbConnection = AdministradorConexciones.ObtenerConexion(cadenaConexion)
                     conn.Open()
                     FillGenerador(conn, CInt(rowEsc!idcat), CInt(rowEsc!idesc))
                     conn.Close()
