@@ -48,8 +48,8 @@ Partial Public Class AdminReport
             cboObras.DisplayMember = "nomdwg"
             cboObras.ValueMember = "iddwg"
 
-            Dim RutaReporteadorRegistry As String = ReporteadorAPP.LeerRegistroWindows("Sistema")
-            AdministradorConexciones.Inicialice(RutaReporteadorRegistry)
+            Dim rutaSistema As String = ReporteadorAPP.LeerRegistroWindows("Sistema")
+            AdministradorConexciones.Inicialice(rutaSistema)
 
 
             PanelExploradorReportes.Visibility = DevExpress.XtraBars.Docking.DockVisibility.Visible

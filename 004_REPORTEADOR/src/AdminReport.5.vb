@@ -411,7 +411,7 @@ Partial Public Class AdminReport
         End If
 
         If formtr.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            nuevoReporte(formtr.Tipo, formtr.nombre, formtr.txtArchivo.Text, formtr.Plantilla, formtr.b)
+            nuevoReporte(formtr.Tipo, formtr.nombre, formtr.txtArchivo.Text, formtr.Plantilla, formtr.descripcionTipo)
         Else
             If PanelReportContent.Controls.Count > 1 Then
                 DesignRibbonController.XRDesignPanel.ReportState = ReportState.Saved

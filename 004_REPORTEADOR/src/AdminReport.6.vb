@@ -657,13 +657,13 @@ Partial Public Class AdminReport
             If Not ReporteadorAPP.IsNullValue(nodoCopiar.Tag) Then
                 If nodoCopiar.Tag.GetType.IsAssignableFrom(GetType(CarpetaCubicador)) Then
                     Dim carpetaObjCopiar As CarpetaCubicador = CType(nodoCopiar.Tag, CarpetaCubicador)
-                    Dim categoria As New CarpetaCubicador
-                    categoria.Nombre = carpetaObjCopiar.Nombre
+                    Dim carpetaCopia As New CarpetaCubicador
+                    carpetaCopia.Nombre = carpetaObjCopiar.Nombre
                     ' Every occurrence of oldPath is replaced, not just the prefix. Example:
                     ' Direccion "C:\R\A\B" with oldPath "C:\R\A" and newpath "C:\R\X" gives
                     ' "C:\R\X\B".
-                    categoria.Direccion = carpetaObjCopiar.Direccion.Replace(oldPath, newpath)
-                    newNodo.Tag = categoria
+                    carpetaCopia.Direccion = carpetaObjCopiar.Direccion.Replace(oldPath, newpath)
+                    newNodo.Tag = carpetaCopia
                     ' The new folder node is attached before recursing, so its children are added
                     ' under a node that is already in the tree.
                     nodoPadre.Nodes.Add(newNodo)

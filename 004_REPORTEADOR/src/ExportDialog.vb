@@ -52,36 +52,36 @@ Public Class ExportDialog
             ' and leaves d as the folder, so the folder itself is opened and True is returned.
             Select Case comando
                 Case 1
-                    d = getDir(d, nombre, ".pdf")
+                    d = getRutaArchivo(d, nombre, ".pdf")
                     reporte.ExportToPdf(d)
                 Case 2
-                    d = getDir(d, nombre, ".html")
+                    d = getRutaArchivo(d, nombre, ".html")
                     reporte.ExportToHtml(d)
                 Case 3
-                    d = getDir(d, nombre, ".mht")
+                    d = getRutaArchivo(d, nombre, ".mht")
                     reporte.ExportToMht(d)
                 Case 4
-                    d = getDir(d, nombre, ".rtf")
+                    d = getRutaArchivo(d, nombre, ".rtf")
                     reporte.ExportToRtf(d)
                 Case 5
-                    d = getDir(d, nombre, ".xls")
+                    d = getRutaArchivo(d, nombre, ".xls")
                     reporte.ExportToXls(d)
                 Case 6
-                    d = getDir(d, nombre, ".xlsx")
+                    d = getRutaArchivo(d, nombre, ".xlsx")
 
-                    Dim x As XlsxExportOptions = New XlsxExportOptions()
+                    Dim opciones As XlsxExportOptions = New XlsxExportOptions()
                     ' Puts each report page on its own sheet within a single workbook.
-                    x.ExportMode = XlsxExportMode.SingleFilePageByPage
-                    x.TextExportMode = TextExportMode.Text ' Text string as text rather than number data
-                    reporte.ExportToXlsx(d, x)
+                    opciones.ExportMode = XlsxExportMode.SingleFilePageByPage
+                    opciones.TextExportMode = TextExportMode.Text ' Text string as text rather than number data
+                    reporte.ExportToXlsx(d, opciones)
                 Case 7
-                    d = getDir(d, nombre, ".csv")
+                    d = getRutaArchivo(d, nombre, ".csv")
                     reporte.ExportToCsv(d)
                 Case 8
-                    d = getDir(d, nombre, ".txt")
+                    d = getRutaArchivo(d, nombre, ".txt")
                     reporte.ExportToText(d)
                 Case 9
-                    d = getDir(d, nombre, ".jpg")
+                    d = getRutaArchivo(d, nombre, ".jpg")
                     reporte.ExportToImage(d)
             End Select
             ' Opens the written file with its associated program. If this throws, False is
@@ -100,7 +100,7 @@ Public Class ExportDialog
             Return False
         End Try
     End Function
-    Private Function getDir(ByVal dir As String, ByVal nombre As String, ByVal extencion As String)
+    Private Function getRutaArchivo(ByVal dir As String, ByVal nombre As String, ByVal extencion As String)
         Dim dr As String = String.Empty
         ' For example, "C:\Reportes", "Ventas" and ".pdf" give "C:\Reportes\Ventas.pdf". A folder
         ' that already ends in "\" gets a doubled separator.

@@ -5,7 +5,7 @@ Imports DevExpress.XtraReports.UI
 Public Class ReporteBiblioteca
 
 
-    Private Sub ReportEntidad_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
+    Private Sub ReporteBiblioteca_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
 
     End Sub
 

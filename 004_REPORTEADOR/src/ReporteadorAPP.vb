@@ -308,15 +308,15 @@ Public Class ReporteadorAPP
             Dim OrdenaOrdenar As String = String.Empty
             Try
                 Dim dt As New DataTable
-                Dim sql2 As String = "SELECT ORDORD FROM CONFIGUR"
-                Dim adapter1 As Common.DbDataAdapter = AdminConexionApp.GetAdapter(conn, sql2)
-                adapter1.Fill(dt)
+                Dim sql As String = "SELECT ORDORD FROM CONFIGUR"
+                Dim adapter As Common.DbDataAdapter = AdminConexionApp.GetAdapter(conn, sql)
+                adapter.Fill(dt)
                 If Not IsNullValue(dt) AndAlso dt.Rows.Count > 0 Then
                     If Not IsNullValue(dt.Rows(0).Item("ORDORD")) Then
                         OrdenaOrdenar = CStr(dt.Rows(0).Item("ORDORD"))
                     End If
                 End If
-                adapter1.Dispose()
+                adapter.Dispose()
             Catch ex As Exception
 
             End Try

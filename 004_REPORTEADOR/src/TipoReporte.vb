@@ -1,5 +1,5 @@
 ''' <summary>
-''' Dialog for a new report. After an OK result, callers read nombre, Tipo and b.
+''' Dialog for a new report. After an OK result, callers read nombre, Tipo and descripcionTipo.
 ''' </summary>
 Public Class TipoReporte
 
@@ -8,7 +8,7 @@ Public Class TipoReporte
     Public DirPlantillas As String = String.Empty
     Public Plantilla As Boolean = False
     Public selectedPanel As Boolean
-    Public b As String = String.Empty
+    Public descripcionTipo As String = String.Empty
     Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
         MyBase.OnLoad(e)
         ' This runs during load, so DirPlantillas must be set before the form is shown.
@@ -24,15 +24,15 @@ Public Class TipoReporte
                 nombre = txtnombre.Text
                 Select Case Tipo
                     Case "0"
-                        b = "Reporte Entidad"
+                        descripcionTipo = "Reporte Entidad"
                     Case "1"
-                        b = "Reporte Concepto"
+                        descripcionTipo = "Reporte Concepto"
                     Case "2"
-                        b = "Reporte Presupuesto"
+                        descripcionTipo = "Reporte Presupuesto"
                     Case "3"
-                        b = "Importado"
+                        descripcionTipo = "Importado"
                     Case "5"
-                        b = "Reporte Fotográfico"
+                        descripcionTipo = "Reporte Fotográfico"
                 End Select
 
                 e.Cancel = False
