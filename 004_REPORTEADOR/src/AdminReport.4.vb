@@ -31,7 +31,7 @@ Partial Public Class AdminReport
                         ' Only rows with tipo 3 get the "Visualizar" item. Any other node, or a
                         ' Tag that is not a DataRow, leaves the menu empty because the exception
                         ' is swallowed.
-                        If CInt(dr("tipo")) = "3" Then
+                        If CInt(dr("tipo")) = 3 Then
                             ContextMenuStrip1.Items.Add("Visualizar")
                             If ReporteadorAPP.IsNullValue(ContextMenuStrip1.Items(0)) = False Then
                                 ContextMenuStrip1.Items(0).ImageIndex = 4
@@ -101,7 +101,7 @@ Partial Public Class AdminReport
                     path = String.Format("{0}\Estandar\", ReporteadorAPP.RutaReporteador)
                     path = String.Format("{0}\Biblioteca.repx", path)
                     If File.Exists(path) Then
-                        _reporte = DirectCast(XtraReport.FromFile(path, True), XtraReport)
+                        _reporte = XtraReport.FromFile(path, True)
                         ' DataSource is the same ReporteBibliotecaDataset1 instance, so this line
                         ' and the next clear the same DefaultView.
                         _reporte.DataSource = Me.ReporteBibliotecaDataset1

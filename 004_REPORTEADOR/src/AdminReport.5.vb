@@ -205,7 +205,7 @@ Partial Public Class AdminReport
             Dim folderNombreProyecto As String = String.Format("{0}{2}{1}", ReporteadorAPP.ObtenerRutaCuantificaciones(), ReporteadorAPP.NombreProyectoActual, IO.Path.DirectorySeparatorChar)
 
             If Not String.IsNullOrEmpty(folderNombreProyecto) AndAlso IO.Directory.Exists(folderNombreProyecto) Then
-                cboObras.SelectedValue = CType(folderNombreProyecto, String)
+                cboObras.SelectedValue = folderNombreProyecto
             Else
                 ' When the current project has no folder, the first listed folder is selected. With no
                 ' folders, nothing is selected.
@@ -268,7 +268,7 @@ Partial Public Class AdminReport
                     nodoHijo.Tag = filaNodoHijo
                     nodoHijo.ImageIndex = 0
                     nodoHijo.SelectedImageIndex = 0
-                    nodoHijo.SelectedImageKey = CType(0, String)
+                    nodoHijo.SelectedImageKey = "0"
                     nodoPrincipal.Nodes.Add(nodoHijo)
 
                     If filasHijas.Length > 0 Then
@@ -550,7 +550,7 @@ Partial Public Class AdminReport
                                 ' This is reached only when GuardarReporte returned without an
                                 ' exception. The list entry and the XML update follow the tree
                                 ' node added above.
-                                listaobras.Add(CType(reporteNuevo, BaseReporte))
+                                listaobras.Add(reporteNuevo)
                                 actxmlObras = True
                                 treeObra = TreeViewObras
                                 actualizarxmlobras(TreeViewObras)

@@ -116,7 +116,7 @@ Public Class ExportDialog
             rutaFile = String.Format("{0}\{1}", My.Computer.FileSystem.SpecialDirectories.Temp, "Reporte" + extencion)
             reporte.ExportToPdf(rutaFile)
             mail.AddAttachment(rutaFile)
-            mail.SendMailPopup("Reporte-" + String.Format("Reporte"), String.Empty)
+            mail.SendMailPopup("Reporte-Reporte", String.Empty)
         Catch ex As Exception
             MessageBox.Show(Me, "Error al enviar el reporte." & vbLf & ex.Message, "Enviar Reporte", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

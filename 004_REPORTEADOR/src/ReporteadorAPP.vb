@@ -78,9 +78,9 @@ Public Class ReporteadorAPP
         ' The registry key depends on the command-line test mode, so that mode decides which
         ' product's settings every lookup reads.
         If ModoTestCubiCADor() Then
-            path = String.Format("SOFTWARE\CubiCADor")
+            path = "SOFTWARE\CubiCADor"
         Else
-            path = String.Format("SOFTWARE\OpusCADPro")
+            path = "SOFTWARE\OpusCADPro"
         End If
 
         ' The key is opened read-only under HKEY_LOCAL_MACHINE. A missing key shows a warning and
