@@ -497,7 +497,7 @@ Partial Public Class AdminReport
                                     reporteNuevo.TipoReporte = "3"
 
                                 ElseIf tipor = "5" Then
-                                    imageIndex = Convert.ToInt16(9)
+                                    imageIndex = Enumeradores.ImagenReporte.Fotografico
                                     direccionReporte = String.Format("{0}\5Fotografico.repx", direccionReporte)
                                     If File.Exists(direccionReporte) Then
                                         Reporte = XtraReport.FromFile(direccionReporte, True)

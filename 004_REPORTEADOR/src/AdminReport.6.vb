@@ -131,8 +131,8 @@ Partial Public Class AdminReport
                 nodo.ImageIndex = 7
                 nodo.SelectedImageIndex = 7
             Case "5"
-                nodo.ImageIndex = 9
-                nodo.SelectedImageIndex = 9
+                nodo.ImageIndex = Enumeradores.ImagenReporte.Fotografico
+                nodo.SelectedImageIndex = Enumeradores.ImagenReporte.Fotografico
         End Select
         listar.Add(reporte)
         Return nodo
