@@ -99,9 +99,6 @@ Partial Public Class AdminReport
         ' Cleared first so that loading again does not add the same nodes twice.
         TreeViewObras.Nodes.Clear()
 
-        Dim nuevoReporte As New ReporteCubicador()
-        Dim ReportesUsuarios As XmlNodeList
-        Dim nodoArbol = New TreeNode
         listaobras = New List(Of Object)
 
         Try
@@ -111,7 +108,6 @@ Partial Public Class AdminReport
             oXMLDoc.Load(ReporteadorAPP.RutaReporteador + "\CubiCADor.xml")
             If oXMLDoc.DocumentElement IsNot Nothing Then
                 Dim oRootElement As XmlElement = oXMLDoc.DocumentElement()
-                ReportesUsuarios = oXMLDoc.SelectNodes("/Reportes/Reporte")
                 Dim carpetas As XmlNodeList = oRootElement.SelectNodes("./Carpeta")
                 If (carpetas IsNot Nothing AndAlso carpetas.Count > 0) Then
                     ProcesaNodosCarpeta(Nothing, carpetas)

@@ -95,9 +95,8 @@ Partial Public Class AdminReport
                 Dim dr As DataRow = selectedNode.Tag
                 If ReporteadorAPP.IsNullValue(dr("tipo")) = False AndAlso CInt(dr("tipo")) = 3 Then
                     Dim path As String
-                    ' This instance is replaced by the file template when Biblioteca.repx exists.
-                    ' When the file is missing, only the error message is shown.
-                    Dim _reporte As XtraReport = New ReporteBiblioteca
+                    ' When Biblioteca.repx is missing, only the error message is shown.
+                    Dim _reporte As XtraReport
                     path = String.Format("{0}\Estandar\", ReporteadorAPP.RutaReporteador)
                     path = String.Format("{0}\Biblioteca.repx", path)
                     If File.Exists(path) Then
@@ -156,7 +155,6 @@ Partial Public Class AdminReport
                     Try
                         rc = DirectCast(selectedNode.Tag, ReporteCubicador)
                         Me.Reporte = rc.Reporte
-                        Dim Titulo As String = String.Empty
                         ' archivoReporte keeps the file of the report now in the designer.
                         archivoReporte = rc.Archivo
                         diseñar(Reporte, rc.Nombre, rc.Archivo, rc.TipoReporte)

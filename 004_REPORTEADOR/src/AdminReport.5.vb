@@ -463,7 +463,6 @@ Partial Public Class AdminReport
                                     Reporte.DataSource = ReporteConceptoDataset1
                                 ElseIf tipor = "1" Then
                                     imageIndex = 3
-                                    Dim report1 As New ReporteConceptos
                                     direccionReporte = String.Format("{0}\1GeneradorSI.repx", direccionReporte)
                                     If File.Exists(direccionReporte) Then
                                         Reporte = XtraReport.FromFile(direccionReporte, True)
@@ -535,7 +534,6 @@ Partial Public Class AdminReport
                                 nodoReporte.ImageIndex = imageIndex
                                 nodoReporte.SelectedImageIndex = imageIndex
                                 Dim nodoPadreNodo As TreeNode = TreeViewObras.SelectedNode
-                                Dim indice As Integer = nodoPadreNodo.Index
                                 nodoPadreNodo.Nodes.Add(nodoReporte)
 
                                 TreeViewObras.SelectedNode = nodoReporte

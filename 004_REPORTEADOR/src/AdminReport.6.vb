@@ -320,7 +320,6 @@ Partial Public Class AdminReport
             Dim nodo As TreeNode = TreeViewObras.SelectedNode
             If nodo IsNot Nothing Then
                 If nodo.Tag.GetType.IsAssignableFrom(GetType(CarpetaCubicador)) Then
-                    Dim carpeta As CarpetaCubicador = CType(nodo.Tag, CarpetaCubicador)
                     ' The first child of the first root node is a reserved section: reports may
                     ' not be added there. Selections that are not folders fall through silently.
                     If nodo Is TreeViewObras.Nodes(0).Nodes(0) Then
@@ -453,7 +452,7 @@ Partial Public Class AdminReport
     End Sub
     Private Sub exportReport(ByVal c As Integer)
 
-        Dim viewer As RunTimeView = New RunTimeView
+        Dim viewer As RunTimeView
 
         ' Expects PanelReportContent to hold at least one control. It acts only when the first one
         ' is a preview RunTimeView, so nothing happens while the designer is shown.
@@ -525,7 +524,7 @@ Partial Public Class AdminReport
             End Select
 
 
-            Dim viewer As RunTimeView = New RunTimeView
+            Dim viewer As RunTimeView
 
             If PanelReportContent.Controls(0).GetType.IsAssignableFrom(GetType(RunTimeView)) Then
 
@@ -612,7 +611,6 @@ Partial Public Class AdminReport
         If (PanelReportesPorObra.Visibility = DockVisibility.Visible) OrElse PanelReportesPorObra.Visibility = DockVisibility.AutoHide Then
             If TreeViewObras.SelectedNode IsNot Nothing Then
 
-                nodoCopiado = Nothing
                 ' This holds a reference to the live node, not a copy, so later edits to that node
                 ' show up when it is pasted.
                 nodoCopiado = TreeViewObras.SelectedNode
@@ -624,8 +622,6 @@ Partial Public Class AdminReport
 
 
         If Not ReporteadorAPP.IsNullValue(TreeViewObras.SelectedNode) Then
-            nodoCopiado = Nothing
-
             nodoCopiado = TreeViewObras.SelectedNode
             ' The node leaves the tree now, but nodoCopiado still holds it detached, with its
             ' children and tags, for a later paste flagged by cortar. The XML is not rewritten

@@ -163,7 +163,6 @@ Partial Public Class AdminReport
                 conn = AdministradorConexciones.ObtenerConexion(cadenaConexion)
                 conn.Open()
 
-                adap = Nothing
                 ' The PRESUPUESTO table is dropped from the budget dataset on each load and is not
                 ' recreated in this method.
                 If ReportePresupuestoDataset1.Tables.Contains("PRESUPUESTO") Then
@@ -172,7 +171,6 @@ Partial Public Class AdminReport
                 ReportePresupuestoDataset1.HP.Rows.Clear()
                 ReporteFotograficoDataset1.HP.Rows.Clear()
 
-                consulta = String.Empty
                 ' For idCat 3 and idEsc 2 this reads table [HP3-2]; the brackets are needed
                 ' because the name contains a hyphen.
                 consulta = String.Format("SELECT * FROM [HP{0}-{1}]", idCat, idesc)

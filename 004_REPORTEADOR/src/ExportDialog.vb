@@ -101,19 +101,16 @@ Public Class ExportDialog
         End Try
     End Function
     Private Function getRutaArchivo(ByVal dir As String, ByVal nombre As String, ByVal extencion As String)
-        Dim dr As String = String.Empty
         ' For example, "C:\Reportes", "Ventas" and ".pdf" give "C:\Reportes\Ventas.pdf". A folder
         ' that already ends in "\" gets a doubled separator.
-        dr = dir + "\" + nombre + extencion
-        Return dr
+        Return dir + "\" + nombre + extencion
     End Function
     Public Sub sendReport(ByVal extencion As String)
         Try
 
-            Dim rutaFile As String = String.Empty
             Dim mail As New MAPI()
             ' The file name in the temp folder is fixed, so each send overwrites the previous one.
-            rutaFile = String.Format("{0}\{1}", My.Computer.FileSystem.SpecialDirectories.Temp, "Reporte" + extencion)
+            Dim rutaFile As String = String.Format("{0}\{1}", My.Computer.FileSystem.SpecialDirectories.Temp, "Reporte" + extencion)
             reporte.ExportToPdf(rutaFile)
             mail.AddAttachment(rutaFile)
             mail.SendMailPopup("Reporte-Reporte", String.Empty)
@@ -124,7 +121,6 @@ Public Class ExportDialog
     
     Private Sub EditDirectorio_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles EditDirectorio.ButtonClick
         Dim folderBrowserDialog As New System.Windows.Forms.FolderBrowserDialog
-        Dim dirTxt As String = String.Empty
         Dim dr As DialogResult = folderBrowserDialog.ShowDialog()
         If dr = DialogResult.OK Then
             EditDirectorio.Text = folderBrowserDialog.SelectedPath

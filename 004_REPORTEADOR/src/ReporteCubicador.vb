@@ -68,7 +68,6 @@ Public Class ReporteCubicador
                 ' Nothing, and the check repeats on each read.
                 If Not String.IsNullOrEmpty(Archivo) AndAlso IO.File.Exists(Archivo) Then
                     Try
-                        sReporte = New DevExpress.XtraReports.UI.XtraReport
                         ' Load errors are swallowed here, so callers get no exception.
                         sReporte = DevExpress.XtraReports.UI.XtraReport.FromFile(Archivo, True)
                     Catch ex As Exception

@@ -70,9 +70,6 @@ Public Class ReporteadorAPP
 
     Public Shared Function LeerRegistroWindows(ByVal subkey As String) As String
         Dim valor As String = String.Empty
-        Dim empresa As String
-
-        empresa = My.Application.Info.CompanyName.ToString
         Dim path As String
 
         ' The registry key depends on the command-line test mode, so that mode decides which
@@ -134,12 +131,11 @@ Public Class ReporteadorAPP
 
     Public Shared ReadOnly Property ObtenerRutaCatalogo(ByVal escenario As String) As Object
         Get
-            Dim rutaOrigen As String = String.Empty
             Dim rutaArchivo As String = String.Empty
 
             ' This is the root of the Windows system drive. With Windows in C:\Windows and
             ' escenario "5", the result is "C:\CubiCADor\Cuantificaciones\ccad5\".
-            rutaOrigen = Path.GetPathRoot(Environment.SystemDirectory)
+            Dim rutaOrigen As String = Path.GetPathRoot(Environment.SystemDirectory)
 
             If Not rutaOrigen Is Nothing Then
                 rutaArchivo = String.Format("{0}CubiCADor\Cuantificaciones\ccad{1}\", rutaOrigen, escenario)

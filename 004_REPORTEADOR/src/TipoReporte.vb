@@ -72,7 +72,6 @@ Public Class TipoReporte
         Try
             Dim _Document As New System.Xml.XmlDocument
             Dim _Tbl As New DataTable()
-            _Tbl = New DataTable
             _Tbl.Columns.Add("Nombre")
             _Tbl.Columns.Add("Direccion")
             _Tbl.Columns.Add("Tipo")
