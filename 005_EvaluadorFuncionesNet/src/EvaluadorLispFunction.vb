@@ -25,42 +25,41 @@ Public Class EvaluadorLispFunction
 
 
     <LispFunction("LispFunctionEvaluarFuncionConParametros")> _
-    Public Function LispFunctionEvaluarFuncionConParametros(ByVal xcadena As ResultBuffer) As ResultBuffer
+    Public Function LispFunctionEvaluarFuncionConParametros(ByVal argumentos As ResultBuffer) As ResultBuffer
         Dim svResultEval As String = String.Empty
         On Error GoTo salida
         Dim cadena As String = String.Empty
-        Dim result As ResultBuffer
         Dim mathPa As Bestcode.MathParser.MathParser
 
-        If xcadena IsNot Nothing AndAlso Not IsDBNull(xcadena) Then
-            Dim ValI As Array = xcadena.AsArray()
+        If argumentos IsNot Nothing AndAlso Not IsDBNull(argumentos) Then
+            Dim valores As Array = argumentos.AsArray()
 
-            If ValI.Length > 0 Then
+            If valores.Length > 0 Then
                 ' Only the first argument is read; CStr converts a non-text value to its text
                 ' form.
-                Dim trval As TypedValue = CType(ValI.GetValue(0), TypedValue)
-                cadena = CStr(trval.Value)
+                Dim argumento As TypedValue = CType(valores.GetValue(0), TypedValue)
+                cadena = CStr(argumento.Value)
             End If
         End If
 
         If Not String.IsNullOrEmpty(cadena) Then
             ' For example, "x*2|x,3" splits into "x*2" and "x,3", which sets x to "3".
-            Dim objetos As String() = cadena.Split("|"c)
-            If objetos.Length > 0 Then
-                Dim funcionPrincipal As String = objetos(0)
+            Dim partes As String() = cadena.Split("|"c)
+            If partes.Length > 0 Then
+                Dim funcionPrincipal As String = partes(0)
 
                 '---- Crear una instancia y calculamos la expresiones ingresando el parametro x
                 mathPa = New Bestcode.MathParser.MathParser()
                 mathPa.Expression = funcionPrincipal
                 mathPa.OptimizationOn = True
-                For Each it As String In objetos
+                For Each parte As String In partes
                     ' This is a reference comparison, so element 0 itself is skipped.
-                    If it IsNot funcionPrincipal Then
-                        Dim objetos2 As String() = it.Split(","c)
-                        If objetos2.Length > 0 Then
+                    If parte IsNot funcionPrincipal Then
+                        Dim parVariable As String() = parte.Split(","c)
+                        If parVariable.Length > 0 Then
                             ' A pair without a comma raises an error here and returns the empty
                             ' result.
-                            mathPa.SetVariable(objetos2(0), objetos2(1), Nothing)
+                            mathPa.SetVariable(parVariable(0), parVariable(1), Nothing)
                         End If
                     End If
                 Next
@@ -70,9 +69,8 @@ Public Class EvaluadorLispFunction
 
 salida:
         Dim arr(0) As TypedValue
-        arr(0) = New TypedValue(LispDataType.Text, svResultEval.ToString())
-        result = New ResultBuffer(arr)
-        Return result
+        arr(0) = New TypedValue(LispDataType.Text, svResultEval)
+        Return New ResultBuffer(arr)
     End Function
 
 End Class
