@@ -9,10 +9,10 @@ Public Class ArranqueTests
 
     <Fact>
     Public Sub StartOpensMainWindowOnAdministrationPage()
-        Dim pagina As Object = Nothing
+        Dim enAdministracion As Boolean
         Dim escritorio As New Escritorio()
-        escritorio.Ejecutar(Sub(ventana) pagina = ventana.RibbonControl.SelectedPage Is ventana.AdminReportPage)
-        Assert.Equal(True, pagina)
+        escritorio.Ejecutar(Sub(ventana) enAdministracion = ventana.RibbonControl.SelectedPage Is ventana.AdminReportPage)
+        Assert.True(enAdministracion)
     End Sub
 
     <Fact>
