@@ -889,9 +889,8 @@ Namespace DevExpress.XtraBars.Ribbon
                 If nested IsNot Nothing Then
                     AddMenuLinks(entry.DropDownItems, nested.ItemLinks)
                 Else
-                    Dim current = link
                     entry.Checked = (TypeOf item Is BarCheckItem AndAlso DirectCast(item, BarCheckItem).Checked)
-                    AddHandler entry.Click, Sub() current.Item.PerformClick(current)
+                    AddHandler entry.Click, Sub() item.PerformClick(link)
                 End If
                 target.Add(entry)
             Next

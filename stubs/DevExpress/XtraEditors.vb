@@ -144,16 +144,15 @@ Namespace DevExpress.XtraEditors
                 old.Dispose()
             Next
             For Each editorButton In Properties.Buttons
-                Dim target = editorButton
                 Dim shown As New EditorButtonControl With {
-                    .Text = If(target.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Combo, "v", "..."),
+                    .Text = If(editorButton.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Combo, "v", "..."),
                     .Cursor = Cursors.Default,
                     .BackColor = SystemColors.Control,
                     .ForeColor = SystemColors.ControlText,
                     .FlatStyle = FlatStyle.Flat,
                     .TabStop = False,
-                    .Tag = target}
-                AddHandler shown.Click, Sub() PerformClick(target)
+                    .Tag = editorButton}
+                AddHandler shown.Click, Sub() PerformClick(editorButton)
                 Controls.Add(shown)
             Next
             PlaceButtons()
