@@ -1,4 +1,0 @@
-Partial Public Class ReporteConceptos
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
