@@ -178,13 +178,6 @@ Partial Public Class AdminReport
         If actxmlObras Then
             Dim xml As System.Xml.XmlTextWriter = Nothing
             Try
-                Dim nombreCarpeta As String = String.Empty
-                Dim direccion As String = String.Empty
-                Dim nombreReporte As String = String.Empty
-                Dim categoria As String = String.Empty
-                Dim archivo As String = String.Empty
-                Dim plantilla As Integer = 0
-                Dim tipo As String = String.Empty
                 ' The whole file is rewritten from the current tree on every call; nothing already
                 ' on disk is merged in.
                 Dim rutaXml As String = String.Format("{0}\CubiCADor.xml", ReporteadorAPP.RutaReporteador)
@@ -193,13 +186,14 @@ Partial Public Class AdminReport
                 xml.WriteStartDocument()
                 xml.WriteStartElement("Reportes")
                 For Each nodo As TreeNode In tree.Nodes
-                    nombreCarpeta = String.Empty
-                    direccion = String.Empty
-                    nombreReporte = String.Empty
-                    categoria = String.Empty
-                    archivo = String.Empty
-                    plantilla = 0
-                    tipo = String.Empty
+                    ' Declared with a value inside the loop, so each node starts from empty fields.
+                    Dim nombreCarpeta As String = String.Empty
+                    Dim direccion As String = String.Empty
+                    Dim nombreReporte As String = String.Empty
+                    Dim categoria As String = String.Empty
+                    Dim archivo As String = String.Empty
+                    Dim plantilla As Integer = 0
+                    Dim tipo As String = String.Empty
                     If nodo.Tag.GetType.IsAssignableFrom(GetType(CarpetaCubicador)) Then
                         Dim carpeta As CarpetaCubicador = CType(nodo.Tag, CarpetaCubicador)
                         xml.WriteStartElement("Carpeta")
@@ -258,21 +252,15 @@ Partial Public Class AdminReport
     ''' and closes the parent element around this call.
     ''' </summary>
     Private Sub crearelementoxml(ByVal nodo As TreeNode, ByVal xml As System.Xml.XmlTextWriter)
-        Dim nombreCarpeta As String = String.Empty
-        Dim direccion As String = String.Empty
-        Dim nombreReporte As String = String.Empty
-        Dim plantilla As String = String.Empty
-        Dim categoria As String = String.Empty
-        Dim archivo As String = String.Empty
-        Dim tipo As String = String.Empty
         For Each nodoHijo As TreeNode In nodo.Nodes
-            nombreCarpeta = String.Empty
-            direccion = String.Empty
-            nombreReporte = String.Empty
-            plantilla = String.Empty
-            categoria = String.Empty
-            archivo = String.Empty
-            tipo = String.Empty
+            ' Declared with a value inside the loop, so each node starts from empty fields.
+            Dim nombreCarpeta As String = String.Empty
+            Dim direccion As String = String.Empty
+            Dim nombreReporte As String = String.Empty
+            Dim plantilla As String = String.Empty
+            Dim categoria As String = String.Empty
+            Dim archivo As String = String.Empty
+            Dim tipo As String = String.Empty
             If nodoHijo.Tag.GetType.IsAssignableFrom(GetType(CarpetaCubicador)) Then
                 Dim carpeta As CarpetaCubicador = CType(nodoHijo.Tag, CarpetaCubicador)
                 xml.WriteStartElement("Carpeta")
