@@ -244,6 +244,7 @@ Partial Public Class AdminReport
                 actxmlObras = False
             Catch ex As Exception
                 If xml IsNot Nothing Then xml.Close()
+                MessageBox.Show(String.Format("Ocurrió el siguiente error:" & vbCrLf & "{0}", ex.Message), "Reporte de Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
     End Sub

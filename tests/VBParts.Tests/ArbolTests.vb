@@ -144,6 +144,20 @@ Public Class ArbolTests
         Assert.Equal({"Esciba un nombre para la carpeta.", "Esciba un nombre para la carpeta."}, escritorio.Mensajes)
     End Sub
 
+    ''' <summary>The index cannot be written (a folder stands in its place): the folder is still made, and the error is shown then and again when closing retries the write.</summary>
+    <Fact>
+    Public Sub CreateFolderShowsFailedIndexWrite()
+        Dim demo = Instalar()
+        Dim escritorio = Correr(Sub(v)
+                                    File.Delete(demo.Ruta("Reportes/CubiCADor.xml"))
+                                    Directory.CreateDirectory(demo.Ruta("Reportes/CubiCADor.xml"))
+                                    Seleccionar(v, Mis)
+                                    v.CrearCarpeta.PerformClick()
+                                    Assert.True(Directory.Exists(demo.Ruta("Reportes/Misreportes/Anopasado")))
+                                End Sub, "Año pasado")
+        Assert.Equal(2, escritorio.Mensajes.Where(Function(m) m.StartsWith("Ocurrió el siguiente error:")).Count())
+    End Sub
+
     <Theory>
     <InlineData(False, Obra, "¿Desas borrar esta carpeta?")>
     <InlineData(True, Obra, "¿Desas borrar esta carpeta?")>

@@ -80,6 +80,7 @@ Public Class DatosTests
                      Dim etiquetas = v.DataSet1.GENERADOR.Select(Function(r) CStr(r("ETIQUETA"))).ToList()
                      ' Two rows for each of the four title concepts of the scenario.
                      Assert.Equal(8, etiquetas.Count)
+                     Assert.Equal(8, v.ReporteFotograficoDataset1.GENERADOR.Count)
                      If campo <> "" Then Assert.Equal(etiquetas.OrderByDescending(Function(e) e, StringComparer.Ordinal), etiquetas)
                  End Sub)
     End Sub
